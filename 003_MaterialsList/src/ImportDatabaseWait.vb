@@ -1,0 +1,40 @@
+''' <summary>
+''' Borderless, topmost wait window shown during import. Its message is FormText drawn in Paint,
+''' because the designer's label is hidden.
+''' </summary>
+Public Class ImportDatabaseWait
+
+    Private m_FormText As String = "Importing Records - Please Wait"
+
+
+    Public Property FormText() As String
+        Get
+            FormText = m_FormText
+        End Get
+        Set(ByVal Value As String)
+            m_FormText = Value
+        End Set
+    End Property
+
+    Private Sub OpeningDataBase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    End Sub
+
+    ''' <summary>
+    ''' Draws a 5-pixel black border and FormText in 16-point Arial at (50, 50).
+    ''' </summary>
+    Private Sub OpeningDataBase_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+
+        Dim graphicsObj As Graphics = e.Graphics
+        Dim myPen As New Pen(Color.Black, 5)
+
+        graphicsObj.DrawRectangle(myPen, 0, 0, Me.Width, Me.Height)
+
+        Dim NormalFont As New Drawing.Font(FontFamily.GenericSansSerif, 10)
+        Dim NewFont As New Drawing.Font("Arial", 16)
+        Dim myBrush2 As New SolidBrush(Color.Black)
+
+        graphicsObj.DrawString(m_FormText, NewFont, myBrush2, 50.0F, 50.0F)
+
+    End Sub
+
+End Class
