@@ -66,7 +66,7 @@ Module GlobalModule
 
     Private MolControl As MolWtCtrl.MolWtCtrl = New MolWtCtrl.MolWtCtrl
 
-    Public NorsatraPropertiesSet As Boolean = False
+    Public CalcacoPropertiesSet As Boolean = False
     Public MatListDataChanged As Boolean
     Public AddToMatListGlobal As Boolean
     Public GlobalReaProMatListData As MaterialsListClass.ReaProMatListStructure
@@ -171,8 +171,8 @@ Module GlobalModule
         Dim AlphaNamePeriod As String
         'Alpha Name change and verification
         'Note Filter and RowCount still apply to existing records in the Materials List
-        Filter = FENNODEXSearchRoutines.HandleQuotes(EditForm.txtAlphaName.Text)
-        AlphaNamePeriod = Filter
+        AlphaNamePeriod = EditForm.txtAlphaName.Text
+        Filter = FENNODEXSearchRoutines.HandleQuotes(AlphaNamePeriod)
 
         Filter = "[Alpha Reactant Name] = '" & Filter & "'"
         dv.RowFilter = Filter
@@ -443,6 +443,8 @@ Module GlobalModule
             MatListViewForm.BindingContext(MatListDataSet, "Materials List").EndCurrentEdit()
 
             MatListViewForm.BindingContext(MatListDataSet, "Materials List").AddNew()
+            ' The added row joins the table's Rows only when its edit ends.
+            MatListViewForm.BindingContext(MatListDataSet, "Materials List").EndCurrentEdit()
             ' The new row is last, so its index is Count - 1. With 25 rows before AddNew, both the
             ' index and the PrimaryKey become 25.
             NewRowIndex = MatListViewForm.BindingContext(MatListDataSet, "Materials List").Count - 1
