@@ -1,0 +1,145 @@
+Imports System.IO
+Imports Xunit
+Imports Bramevan
+
+''' <summary>
+''' The main form as the program builds it: shown, a box entered, a value typed and its Calc
+''' button or OK clicked.
+''' </summary>
+Public Class ConverterTests
+    Implements IDisposable
+
+    Private ReadOnly Main As BramevanMain
+
+    Public Sub New()
+        File.Delete(ConfigurationFile)
+        Main = New BramevanMain
+        Main.Show()
+        Application.DoEvents()
+    End Sub
+
+    Friend Shared ReadOnly Property ConfigurationFile() As String
+        Get
+            Return Path.Combine(Application.StartupPath, "BramevanConfiguration.xml")
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Using New DialogAnswerer()
+            Main.Close()
+        End Using
+        Main.Dispose()
+        File.Delete(ConfigurationFile)
+    End Sub
+
+    ''' <summary>
+    ''' Enters the box (its tab shown first) and types the text.
+    ''' </summary>
+    Friend Shared Sub Enter(ByVal Box As TextBox, ByVal Text As String)
+        Dim Tabs As TabControl = CType(Box.Parent.Parent, TabControl)
+        Tabs.SelectedTab = CType(Box.Parent, TabPage)
+        Application.DoEvents()
+        Box.Focus()
+        Application.DoEvents()
+        Box.Text = Text
+    End Sub
+
+    <Fact>
+    Public Sub OneInchIsTwoPointFiveFourCentimeters()
+        Enter(Main.txtLengthInches, "1")
+        Main.cmdCalcLength.PerformClick()
+        Assert.Equal("2.54", Main.txtLengthCentimeters.Text)
+        Assert.Equal("0.0254", Main.txtLengthMeter.Text)
+    End Sub
+
+    <Fact>
+    Public Sub HundredDegreesCelsiusIsFahrenheitAndKelvin()
+        Enter(Main.txtTempDegC, "100")
+        Main.cmdCalcPressTemp.PerformClick()
+        Assert.Equal("212", Main.txtTempDegF.Text)
+        Assert.Equal("373", Main.txtTempDegK.Text)
+    End Sub
+
+    <Fact>
+    Public Sub HoursGiveSecondsAndYearsOfferTheLeapYearChoices()
+        Enter(Main.txtTimeHours, "2")
+        Main.cmdCalcTime.PerformClick()
+        Assert.Equal("7200", Main.txtTimeSeconds.Text)
+
+        Enter(Main.txtTimeYears, "6")
+        Main.cmdCalcTime.PerformClick()
+        Assert.Equal("2191.5", Main.txtTimeDays.Text)
+        Assert.True(Main.op365Plus1LeapYear.Visible)
+        Assert.EndsWith(" 1 leap year.", Main.op365PlusLeapYear.Text)
+        Assert.EndsWith(" 2 leap years.", Main.op365Plus1LeapYear.Text)
+        Main.op365Plus1LeapYear.PerformClick()
+        Assert.Equal("2192", Main.txtTimeDays.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DegreesGiveRadiansAndDegMinSecAndBack()
+        Enter(Main.txtAngleDegrees, "90")
+        Main.cmdCalcAngles.PerformClick()
+        Assert.Equal("1.5708", Main.txtAngleRadians.Text)
+        Assert.Equal("90° 0' 0""", Main.txtAngleDegMinSec.Text)
+
+        Enter(Main.txtAngleDegMinSec, "45° 30' 36""")
+        Main.cmdCalcAngles.PerformClick()
+        Assert.Equal("45.51", Main.txtAngleDegrees.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BoilingPointAt760IsSolvedFromTheOtherTwoBoxes()
+        Main.txtCompoundGroup.Text = "6"
+        Enter(Main.txtBPatPressure, "100")
+        Enter(Main.txtBPPressure, "760")
+        Main.cmdCalcBP.PerformClick()
+        Assert.Equal(100.0, Val(Main.txtBPat760.Text), 1)
+
+        Enter(Main.txtBPPressure, "10")
+        Main.txtBPat760.Text = ""
+        Main.cmdCalcBP.PerformClick()
+        Assert.InRange(Val(Main.txtBPat760.Text), 150.0, 300.0)
+    End Sub
+
+    <Fact>
+    Public Sub InputChecksRefuseLettersBelowAbsoluteZeroAndClassNine()
+        Using Answerer As New DialogAnswerer()
+            Enter(Main.txtLengthInches, "abc")
+            Main.txtLengthFeet.Focus()
+            Application.DoEvents()
+            Assert.Equal({"BRAMEVAN Input Error"}, Answerer.Seen)
+            Assert.Same(Main.txtLengthInches, Main.ActiveControl)
+
+            Enter(Main.txtTempDegF, "-500")
+            Main.txtTempDegC.Focus()
+            Application.DoEvents()
+            Assert.Equal(2, Answerer.Seen.Count)
+            Assert.Same(Main.txtTempDegF, Main.ActiveControl)
+
+            Enter(Main.txtTempDegF, "-400")
+            Main.txtTempDegC.Focus()
+            Application.DoEvents()
+            Assert.Equal(2, Answerer.Seen.Count)
+
+            Main.txtCompoundGroup.Focus()
+            Main.txtCompoundGroup.Text = "9"
+            Main.txtBPat760.Focus()
+            Application.DoEvents()
+            Assert.Equal("8", Main.txtCompoundGroup.Text)
+            Assert.Equal(3, Answerer.Seen.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OverflowStopsTheConversionWithItsMessage()
+        Using Answerer As New DialogAnswerer()
+            Enter(Main.txtLengthMiles, "1e308")
+            Main.cmdCalcLength.PerformClick()
+            Assert.Equal({"BRAMEVAN Overflow Error"}, Answerer.Seen)
+        End Using
+        Assert.Equal("", Main.txtLengthMeter.Text)
+        Assert.False(OverflowError)
+    End Sub
+
+End Class
