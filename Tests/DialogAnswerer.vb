@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Answers the modal forms (dialogs and message boxes) that the code under test opens: while it
-''' lives, each visible modal form gets the next answer in turn, and its caption is kept in Seen.
+''' lives, each visible modal form gets the next answer in turn, and its caption is kept in Seen
+''' (with the error, where an answer fails).
 ''' With no answer left, the form is closed. The form opened last is answered first.
 ''' </summary>
 Friend Class DialogAnswerer
@@ -34,7 +35,12 @@ Friend Class DialogAnswerer
     Private Sub Answer(ByVal OpenForm As Form)
         Answering = False
         Seen.Add(OpenForm.Text)
-        If Answers.Count > 0 Then Answers.Dequeue()(OpenForm) Else OpenForm.Close()
+        Try
+            If Answers.Count > 0 Then Answers.Dequeue()(OpenForm) Else OpenForm.Close()
+        Catch ex As Exception
+            Seen.Add(ex.ToString())
+            OpenForm.Close()
+        End Try
     End Sub
 
     Public Shared Function Click(ByVal ButtonName As String) As Action(Of Form)

@@ -74,9 +74,9 @@ Public Class AddToMatListForm
         AddToMatListGlobal = False
         Call Move_N_P_MatListSelection(I)
 
-        ' The form is hidden, not closed, so the same instance and its control values survive for
-        ' the next Show.
-        Me.Hide()
+        ' Closing a modal dialog only hides it, so the same instance and its control values
+        ' survive for the next ShowDialog; unlike Hide, it also gives the owner back its input.
+        Me.Close()
     End Sub
 
 

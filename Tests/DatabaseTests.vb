@@ -1,0 +1,148 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+Imports Xunit
+Imports Bramevan
+Imports MaterialsList
+
+''' <summary>
+''' The File and Lists menus' materials lists, on .cdb files made for each test from the one that
+''' ships with the program.
+''' </summary>
+Public Class DatabaseTests
+    Implements IDisposable
+
+    Private ReadOnly Main As BramevanMain
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "BramevanTests")
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+        File.Delete(ConverterTests.ConfigurationFile)
+        Main = New BramevanMain
+        Main.Show()
+        ConfigurationValuesToSave.DefaultDatabaseName = MakeMatList("Main.cdb", {"Water", "1", 0, 100, 760}, {"Ethanol", "0.8", 0, 78.4, 760}, {"Hydrochloric acid", "12", 1, DBNull.Value, DBNull.Value})
+        MatListDBOpen = False
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Main.Close()
+        File.Delete(ConverterTests.ConfigurationFile)
+        Directory.Delete(Folder, True)
+    End Sub
+
+    ''' <summary>
+    ''' A copy of the shipped list holding the materials given as name, density, Dens Conc Wt,
+    ''' boiling point and pressure.
+    ''' </summary>
+    Private Function MakeMatList(ByVal Name As String, ByVal ParamArray Materials()() As Object) As String
+        Dim FileName As String = Path.Combine(Folder, Name)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GalridexMatLst-Ver4_0.cdb"), FileName, True)
+        Using Connection As New SqliteConnection("Data Source=" & FileName)
+            Connection.Open()
+            For Each Material() As Object In Materials
+                Using Command As New SqliteCommand("INSERT INTO [Materials List] ([Reactant Name], [Alpha Reactant Name], Density, [Dens Conc Wt], [Boiling Point], Pressure) VALUES (?, ?, ?, ?, ?, ?)", Connection)
+                    For Each Value As Object In {Material(0), Material(0), Material(1), Material(2), Material(3), Material(4)}
+                        Command.Parameters.Add(New SqliteParameter() With {.Value = Value})
+                    Next
+                    Command.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        Return FileName
+    End Function
+
+    Private Function ReadMatList(ByVal FileName As String) As Dictionary(Of String, String)
+        Dim Densities As New Dictionary(Of String, String)
+        Using Connection As New SqliteConnection("Data Source=" & FileName)
+            Connection.Open()
+            Using Reader As SqliteDataReader = New SqliteCommand("SELECT [Reactant Name], Density FROM [Materials List]", Connection).ExecuteReader()
+                While Reader.Read()
+                    Densities(Reader.GetString(0)) = Reader.GetString(1)
+                End While
+            End Using
+        End Using
+        Return Densities
+    End Function
+
+    <Fact>
+    Public Sub AddedMaterialIsInTheFileAfterTheListCloses()
+        Dim Listed As Integer
+        Dim AddEthanol As Action(Of Form) = Sub(Dialog)
+                                                Dim Add As AddToMatListForm = CType(Dialog, AddToMatListForm)
+                                                Add.txtReaProName.Focus()
+                                                Add.txtReaProName.Text = "2-Propanol"
+                                                Add.txtDensConcWt.Text = "0.786"
+                                                Add.txtBP.Text = "82.5"
+                                                Add.txtAlphaName.Focus()
+                                                Application.DoEvents()
+                                                Add.cmdRefreshDisplay.PerformClick()
+                                                Add.cmdYes.PerformClick()
+                                            End Sub
+        Using Answerer As New DialogAnswerer(Sub(Dialog)
+                                                 Listed = CType(Dialog, MatListForm).lstMatList.Items.Count
+                                                 DialogAnswerer.Click("cmdAdd")(Dialog)
+                                             End Sub, AddEthanol, DialogAnswerer.Click("cmdOK"))
+            Main.mnsListsMaterialsList.PerformClick()
+        End Using
+        Assert.Equal(3, Listed)
+        Dim Stored As Dictionary(Of String, String) = ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName)
+        Assert.Equal("0.786", Stored("2-Propanol"))
+        Assert.Equal(4, Stored.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ImportAddsNewNamesAndOverwritesAKnownOneWhenAnsweredYes()
+        Dim ImportFile As String = MakeMatList("Import.cdb", {"Water", "0.998", 0, 100, 760}, {"Methanol", "0.79", 0, 64.7, 760})
+        Dim Import As Action(Of Form) = Sub(Dialog)
+                                            GlobalModule.ImportDBName = ImportFile
+                                            CType(Dialog, MatListForm).FormRaiseImportMatListClickEvent()
+                                            ImportMaterialsList()
+                                        End Sub
+        Using Answerer As New DialogAnswerer(Import, DialogAnswerer.Click("cmdYes"), DialogAnswerer.Click("cmdOK"))
+            Main.mnsListsMaterialsList.PerformClick()
+        End Using
+        Dim Stored As Dictionary(Of String, String) = ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName)
+        Assert.Equal("0.998", Stored("Water"))
+        Assert.Equal("0.79", Stored("Methanol"))
+        Assert.Equal(4, Stored.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DensityListShowsDensitiesAndConvertsWeightToVolume()
+        Dim Listed As Integer, Volume As String = ""
+        Using Answerer As New DialogAnswerer(Sub(Dialog)
+                                                 Dim Density As DensityList = CType(Dialog, DensityList)
+                                                 Listed = Density.lstCompoundDensityList.Items.Count
+                                                 Density.lstCompoundDensityList.SelectedIndex = 0
+                                                 Density.txtWeight.Focus()
+                                                 Density.txtWeight.Text = "10"
+                                                 Density.cmdCalc.PerformClick()
+                                                 Volume = Density.txtVolume.Text
+                                                 Density.chkCopyToWeight.Checked = True
+                                                 Density.chkCopyToVolume.Checked = True
+                                                 Density.cmdOK.PerformClick()
+                                             End Sub)
+            Main.mnsListsDensityList.PerformClick()
+        End Using
+        Assert.Equal(2, Listed)
+        Assert.Equal("12.5", Volume)
+        Assert.Equal("10", Main.txtWeightGrams.Text)
+        Assert.Equal("12.5", Main.txtVolumeMilliliters.Text)
+        Assert.True(ConfigurationValuesToSave.IsCopyValueToVolume)
+    End Sub
+
+    <Fact>
+    Public Sub ChosenMaterialIsCopiedToTheBoilingPointBoxes()
+        Using Answerer As New DialogAnswerer(Sub(Dialog)
+                                                 Dim List As MatListForm = CType(Dialog, MatListForm)
+                                                 List.lstMatList.SelectedIndex = List.lstMatList.FindStringExact("Ethanol")
+                                                 List.chkCopyToDegC.Checked = True
+                                                 List.cmdOK.PerformClick()
+                                             End Sub)
+            Main.mnsListsMaterialsList.PerformClick()
+        End Using
+        Assert.Same(Main.tbPressTempBP, Main.tbcConversions.SelectedTab)
+        Assert.Equal(78.4, Val(Main.txtBPatPressure.Text), 3)
+        Assert.Equal("760", Main.txtBPPressure.Text)
+    End Sub
+
+End Class
