@@ -158,7 +158,7 @@ Module ConversionModule
     ''' minutes and seconds may be left out) as degrees. DegZero is set for a blank or zero entry.
     ''' </summary>
     Public Function DegMinSecToDeg(ByVal Text As String, ByRef DegZero As Boolean) As Double
-        Dim Parts() As String = Text.Trim().TrimStart("-"c).Split(DegMinSecMarks, StringSplitOptions.RemoveEmptyEntries)
+        Dim Parts() As String = DegMinSecParts(Text)
         Dim Degrees As Double
         For Index As Integer = 0 To Math.Min(Parts.Length, 3) - 1
             Degrees += Val(Parts(Index)) / 60 ^ Index
@@ -172,10 +172,17 @@ Module ConversionModule
     Private ReadOnly DegMinSecMarks() As Char = {"°"c, "'"c, """"c, " "c, ":"c}
 
     ''' <summary>
+    ''' The numbers of a deg-min-sec entry, its sign and marks left out.
+    ''' </summary>
+    Private Function DegMinSecParts(ByVal Text As String) As String()
+        Return Text.Trim().TrimStart("-"c).Split(DegMinSecMarks, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>
     ''' True when the text reads as a deg-min-sec entry: up to three numbers apart from marks.
     ''' </summary>
     Public Function IsDegMinSec(ByVal Text As String) As Boolean
-        Dim Parts() As String = Text.Trim().TrimStart("-"c).Split(DegMinSecMarks, StringSplitOptions.RemoveEmptyEntries)
+        Dim Parts() As String = DegMinSecParts(Text)
         Return Parts.Length <= 3 AndAlso Parts.All(Function(Part) IsNumeric(Part))
     End Function
 
