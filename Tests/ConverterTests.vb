@@ -142,4 +142,32 @@ Public Class ConverterTests
         Assert.False(OverflowError)
     End Sub
 
+    <Fact>
+    Public Sub CaloriesPerHourBoxConverts()
+        Enter(Main.lblzPowerCaloriesPerHour, "3600")
+        Main.cmdCalcPower.PerformClick()
+        Assert.Equal("60", Main.txtPowerCaloriesPerMinute.Text)
+        Assert.Equal("4.184", Main.txtPowerWatts.Text)
+        Assert.Equal("0.004184", Main.txtPowerKilowatts.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AngleTabConvertsAgainAfterAnOverflow()
+        Using Answerer As New DialogAnswerer()
+            Enter(Main.txtAngleRadians, "1e308")
+            Main.cmdCalcAngles.PerformClick()
+            Enter(Main.txtAngleDegrees, "45")
+            Main.cmdCalcAngles.PerformClick()
+            Assert.Equal({"BRAMEVAN Overflow Error"}, Answerer.Seen)
+        End Using
+        Assert.Equal("0.785398", Main.txtAngleRadians.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ExponentResultsKeepTheFiguresAskedFor()
+        Enter(Main.txtLengthMiles, "1")
+        Main.cmdCalcLength.PerformClick()
+        Assert.Equal("1.609344e13", Main.txtLengthAngstroms.Text)
+    End Sub
+
 End Class

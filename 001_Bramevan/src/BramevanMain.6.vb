@@ -253,7 +253,8 @@ Partial Public Class BramevanMain
         txtPowerHorsepower.Validating, _
         txtPowerFootPoundsPerMinute.Validating, _
         txtPowerBTUsPerMinute.Validating, _
-        txtPowerBTUsPerHour.Validating
+        txtPowerBTUsPerHour.Validating, _
+        lblzPowerCaloriesPerHour.Validating
 
         Gen_Validating_Routine(sender, e)
 
@@ -513,7 +514,8 @@ Partial Public Class BramevanMain
         txtPowerHorsepower.TextChanged, _
         txtPowerFootPoundsPerMinute.TextChanged, _
         txtPowerBTUsPerMinute.TextChanged, _
-        txtPowerBTUsPerHour.TextChanged
+        txtPowerBTUsPerHour.TextChanged, _
+        lblzPowerCaloriesPerHour.TextChanged
 
         Bramevan.ErrorSetFlag = False
 

@@ -21,6 +21,7 @@ Partial Public Class BramevanMain
         End If
 
         GeneralConversionRoutine(UnitValueFocusTag, AngleMinTag, AngleMaxTag)
+        If OverflowError = True Then OverflowError = False : Exit Sub
 
         For Cnt1 = AngleMinTag To AngleMaxTag
             ' The deg-min-sec box is refreshed even when it has focus, so its text always matches

@@ -135,7 +135,8 @@ Module ConversionModule
         If Text.IndexOf("E") < 0 Then Return Text
         Dim Plain As String = ConvertLargeValues(Text)
         If Plain <> "Error" Then Return Plain
-        Return Double.Parse(Text, CultureInfo.InvariantCulture).ToString("0.0####e00;-0.0####e00;0", CultureInfo.InvariantCulture)
+        Dim Pattern As String = "0.0" & New String("#"c, Math.Max(Digits - 2, 0)) & "e00"
+        Return Double.Parse(Text, CultureInfo.InvariantCulture).ToString(Pattern & ";-" & Pattern & ";0", CultureInfo.InvariantCulture)
     End Function
 
     ''' <summary>
