@@ -31,7 +31,7 @@ Public Class DatabaseTests
 
     ''' <summary>
     ''' A copy of the shipped list holding the materials given as name, density, Dens Conc Wt,
-    ''' boiling point and pressure.
+    ''' boiling point, pressure and, where given, the formula's RTF.
     ''' </summary>
     Private Function MakeMatList(ByVal Name As String, ByVal ParamArray Materials()() As Object) As String
         Dim FileName As String = Path.Combine(Folder, Name)
@@ -39,8 +39,8 @@ Public Class DatabaseTests
         Using Connection As New SqliteConnection("Data Source=" & FileName)
             Connection.Open()
             For Each Material() As Object In Materials
-                Using Command As New SqliteCommand("INSERT INTO [Materials List] ([Reactant Name], [Alpha Reactant Name], Density, [Dens Conc Wt], [Boiling Point], Pressure) VALUES (?, ?, ?, ?, ?, ?)", Connection)
-                    For Each Value As Object In {Material(0), Material(0), Material(1), Material(2), Material(3), Material(4)}
+                Using Command As New SqliteCommand("INSERT INTO [Materials List] ([Reactant Name], [Alpha Reactant Name], Density, [Dens Conc Wt], [Boiling Point], Pressure, [Emp FormulaRTF]) VALUES (?, ?, ?, ?, ?, ?, ?)", Connection)
+                    For Each Value As Object In {Material(0), Material(0), Material(1), Material(2), Material(3), Material(4), If(Material.Length > 5, Material(5), DBNull.Value)}
                         Command.Parameters.Add(New SqliteParameter() With {.Value = Value})
                     Next
                     Command.ExecuteNonQuery()
@@ -50,43 +50,104 @@ Public Class DatabaseTests
         Return FileName
     End Function
 
-    Private Function ReadMatList(ByVal FileName As String) As Dictionary(Of String, String)
-        Dim Densities As New Dictionary(Of String, String)
+    Private Function ReadMatList(ByVal FileName As String, Optional ByVal Column As String = "Density") As Dictionary(Of String, String)
+        Dim Values As New Dictionary(Of String, String)
         Using Connection As New SqliteConnection("Data Source=" & FileName)
             Connection.Open()
-            Using Reader As SqliteDataReader = New SqliteCommand("SELECT [Reactant Name], Density FROM [Materials List]", Connection).ExecuteReader()
+            Using Reader As SqliteDataReader = New SqliteCommand("SELECT [Reactant Name], [" & Column & "] FROM [Materials List]", Connection).ExecuteReader()
                 While Reader.Read()
-                    Densities(Reader.GetString(0)) = Reader.GetString(1)
+                    Values(Reader.GetString(0)) = Reader.GetValue(1).ToString()
                 End While
             End Using
         End Using
-        Return Densities
+        Return Values
     End Function
+
+    ''' <summary>
+    ''' Answers the Add Material dialog: 2-Propanol, density 0.786, boiling point 82.5.
+    ''' </summary>
+    Private Shared ReadOnly AddPropanol As Action(Of Form) = Sub(Dialog)
+                                                                 Dim Add As AddToMatListForm = CType(Dialog, AddToMatListForm)
+                                                                 Add.txtReaProName.Focus()
+                                                                 Add.txtReaProName.Text = "2-Propanol"
+                                                                 Add.txtDensConcWt.Text = "0.786"
+                                                                 Add.txtBP.Text = "82.5"
+                                                                 Add.txtAlphaName.Focus()
+                                                                 Application.DoEvents()
+                                                                 Add.cmdRefreshDisplay.PerformClick()
+                                                                 Add.cmdYes.PerformClick()
+                                                             End Sub
 
     <Fact>
     Public Sub AddedMaterialIsInTheFileAfterTheListCloses()
         Dim Listed As Integer
-        Dim AddEthanol As Action(Of Form) = Sub(Dialog)
-                                                Dim Add As AddToMatListForm = CType(Dialog, AddToMatListForm)
-                                                Add.txtReaProName.Focus()
-                                                Add.txtReaProName.Text = "2-Propanol"
-                                                Add.txtDensConcWt.Text = "0.786"
-                                                Add.txtBP.Text = "82.5"
-                                                Add.txtAlphaName.Focus()
-                                                Application.DoEvents()
-                                                Add.cmdRefreshDisplay.PerformClick()
-                                                Add.cmdYes.PerformClick()
-                                            End Sub
         Using Answerer As New DialogAnswerer(Sub(Dialog)
                                                  Listed = CType(Dialog, MatListForm).lstMatList.Items.Count
                                                  DialogAnswerer.Click("cmdAdd")(Dialog)
-                                             End Sub, AddEthanol, DialogAnswerer.Click("cmdOK"))
+                                             End Sub, AddPropanol, DialogAnswerer.Click("cmdOK"))
             Main.mnsListsMaterialsList.PerformClick()
         End Using
         Assert.Equal(3, Listed)
         Dim Stored As Dictionary(Of String, String) = ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName)
         Assert.Equal("0.786", Stored("2-Propanol"))
         Assert.Equal(4, Stored.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FirstMaterialIsAddedToTheShippedEmptyList()
+        ConfigurationValuesToSave.DefaultDatabaseName = MakeMatList("Empty.cdb")
+        Dim Selected As String = ""
+        Using Answerer As New DialogAnswerer(DialogAnswerer.Click("cmdAdd"), AddPropanol,
+                                             Sub(Dialog)
+                                                 Selected = CType(Dialog, MatListForm).lstMatList.Text
+                                                 DialogAnswerer.Click("cmdOK")(Dialog)
+                                             End Sub)
+            Main.mnsListsMaterialsList.PerformClick()
+            Assert.Equal(3, Answerer.Seen.Count)
+        End Using
+        Assert.Equal("Propanol, 2-", Selected)
+        Assert.Equal("0.786", ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName)("2-Propanol"))
+    End Sub
+
+    <Fact>
+    Public Sub EditShowsAndKeepsTheSelectedRecordsFormula()
+        Dim Formula As New RichTextBox With {.Text = "C2H6O"}
+        ConfigurationValuesToSave.DefaultDatabaseName = MakeMatList("Formula.cdb", {"Ethanol", "0.789", 0, 78.5, 760, Formula.Rtf}, {"Water", "1", 0, 100, 760})
+        Dim Shown As String = ""
+        Using Answerer As New DialogAnswerer(Sub(Dialog)
+                                                 Dim List As MatListForm = CType(Dialog, MatListForm)
+                                                 List.lstMatList.SelectedIndex = List.lstMatList.FindStringExact("Ethanol")
+                                                 List.cmdEdit.PerformClick()
+                                                 List.cmdOK.PerformClick()
+                                             End Sub,
+                                             Sub(Dialog)
+                                                 Dim Edit As AddToMatListForm = CType(Dialog, AddToMatListForm)
+                                                 Shown = Edit.stbMoleFormula.Text
+                                                 Edit.txtBP.Focus()
+                                                 Edit.txtBP.Text = "78.25"
+                                                 Edit.cmdYes.PerformClick()
+                                             End Sub)
+            Main.mnsListsMaterialsList.PerformClick()
+        End Using
+        Assert.Equal("C2H6O", Shown.TrimEnd())
+        Formula.Rtf = ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName, "Emp FormulaRTF")("Ethanol")
+        Assert.Equal("C2H6O", Formula.Text.TrimEnd())
+        Assert.Equal("78.25", ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName, "Boiling Point")("Ethanol"))
+    End Sub
+
+    <Fact>
+    Public Sub AFileThatIsNoMaterialsListLeavesNoListSelected()
+        Dim NotAList As String = Path.Combine(Folder, "notalist.cdb")
+        File.WriteAllText(NotAList, "not a materials list")
+        Using Answerer As New DialogAnswerer(Sub(Dialog)
+                                                 Dialog.Controls.OfType(Of ComboBox).First(Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = NotAList
+                                                 Dialog.Controls.OfType(Of Button).First(Function(Open) Open.Text = "Open").PerformClick()
+                                             End Sub)
+            Main.mnsFileOpenMatList.PerformClick()
+            Main.mnsListsDensityList.PerformClick()
+            Assert.Equal(3, Answerer.Seen.Count)
+        End Using
+        Assert.Equal("No Database Selected", ConfigurationValuesToSave.DefaultDatabaseName)
     End Sub
 
     <Fact>

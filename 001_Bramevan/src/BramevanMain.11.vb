@@ -77,6 +77,7 @@ Partial Public Class BramevanMain
                 OleDbSelectCommand1.ExecuteReader().Close()
             Catch ex As Exception
                 MatListDBOpen = False
+                ConfigurationValuesToSave.DefaultDatabaseName = "No Database Selected"
                 MessageBox.Show("The materials list " & CurrentDatabaseName & " cannot be opened." & vbCrLf & ex.Message, _
                 "BRAMEVAN Materials List", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Finally

@@ -46,6 +46,7 @@ Public Class ScriptTextBox
     Public Event DataIndicatorVisibleStatus_Change(ByVal sender As Object, ByVal e As EventArgs)
     Private m_ControlOrAltKeyDown As Boolean
     Private m_TextBeingPasted As Boolean = False
+    Private m_TextChangedRaised As Boolean
     Public ControlLoading As Boolean
 
     <System.ComponentModel.Description("The text contained in the control."), System.ComponentModel.DefaultValue("SubscriptTextBox")> Public Property TextProp() As String
@@ -77,7 +78,10 @@ Public Class ScriptTextBox
         End Get
         Set(ByVal Value As String)
             m_RTFText = Value
+            m_TextChangedRaised = False
             txtTextBox.Rtf = m_RTFText
+            ' Mono's RichTextBox raises no TextChanged when its Rtf is set.
+            If Not m_TextChangedRaised Then RaiseEvent TextChanged(Me, EventArgs.Empty)
         End Set
     End Property
 
@@ -247,6 +251,7 @@ Public Class ScriptTextBox
 
 
     Private Sub txtTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTextBox.TextChanged
+        m_TextChangedRaised = True
         ' Pending window messages are processed before the event is raised and the width is
         ' measured, so other handlers can run re-entrantly at this point.
         System.Windows.Forms.Application.DoEvents()

@@ -540,6 +540,10 @@ Module GlobalModule
             End If
 
         End With
+        ' Under Mono, lstMatList and the bound boxes miss the first row added to an empty list: the
+        ' row's blank Dens Conc Wt breaks the DensConcWtFormProp binding as it becomes current, and
+        ' no later move of the position pushes its values. The refresh gives them the added row.
+        If MatListUpdate_Type = MatListUpdateType.AddMaterial Then CType(GlobalMatListForm.BindingContext(MatListDataSet.Tables("Materials List")), CurrencyManager).Refresh()
         Move_N_P_MatListSelection(NewRowIndex)
     End Sub
     ''' <summary>
