@@ -13,6 +13,9 @@ Public Class MolWtCtrlTests
 
         Control.MolecularFormula = "2h2o"
         Assert.Equal(0.1, Control.MolecularWeight)
+
+        Control.MolecularFormula = ""
+        Assert.Equal(0.0, Control.MolecularWeight)
     End Sub
 
     <Fact>

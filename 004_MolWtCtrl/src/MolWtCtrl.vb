@@ -591,8 +591,8 @@ Public Class MolWtCtrl
         Dim strCh2 As String 'Second letter of each word in the molecular formula
         Const NonAATokens As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ" 'Holds all the non amino acid letters
         Dim intSubscriptLen As Integer
-        'Check if the first letter in the molecular formula is non ambiguous. Solves problem of Cal Molecular weight and interpretation of AA string
-        If Asc(Left(strMolecularFormula, 1)) >= 48 And Asc(Left(strMolecularFormula, 1)) <= 57 Then
+        'Check if the first letter in the molecular formula, after any leading spaces, is non ambiguous. Solves problem of Cal Molecular weight and interpretation of AA string
+        If Len(LTrim(strMolecularFormula)) > 0 AndAlso (Asc(Left(LTrim(strMolecularFormula), 1)) >= 48 And Asc(Left(LTrim(strMolecularFormula), 1)) <= 57) Then
             CalcMolecularWeight = 0.1
             Exit Function
         End If
