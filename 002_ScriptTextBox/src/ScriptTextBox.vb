@@ -47,6 +47,12 @@ Public Class ScriptTextBox
     Private m_ControlOrAltKeyDown As Boolean
     Private m_TextBeingPasted As Boolean = False
     Private m_TextChangedRaised As Boolean
+    ''' <summary>
+    ''' The fonts that SubscriptNumbers gives the selection, built again only when the box's font
+    ''' name or the size changes, not on every key.
+    ''' </summary>
+    Private m_SubscriptFont As Font
+    Private m_NormalFont As Font
     Public ControlLoading As Boolean
 
     <System.ComponentModel.Description("The text contained in the control."), System.ComponentModel.DefaultValue("SubscriptTextBox")> Public Property TextProp() As String
@@ -272,6 +278,8 @@ Public Class ScriptTextBox
             m_DataIndicatorVisible = False
         End If
 
+        Graphic.Dispose()
+
         ' Raised only when visibility flips, not on every text change.
         If tmpVisible <> m_DataIndicatorVisible Then RaiseEvent DataIndicatorVisibleStatus_Change(Me, e)
     End Sub
@@ -324,10 +332,9 @@ Public Class ScriptTextBox
             RTFBox.SelectionLength = 1
             SubscriptNumbers(Asc(RTFBox.SelectedText), RTFBox)
         Next
-        ' After the loop the selection sits on the last converted character, so adding one leaves
-        ' the caret just after the range.
-        txtTextBox.SelectionStart += 1
-        txtTextBox.SelectionLength = 0
+        ' The caret is left just after the range, in the box that was converted.
+        RTFBox.SelectionStart = intSelectionStart + intSelectionLength
+        RTFBox.SelectionLength = 0
     End Sub
     Private Sub SubscriptNumbers(ByVal intKeyCharASCValue As Integer, ByVal RTFBox As System.Windows.Forms.RichTextBox)
         ' When disabled, neither the subscript style nor the reset is applied, so new characters
@@ -342,11 +349,13 @@ Public Class ScriptTextBox
         ' baseline.
         If intKeyCharASCValue >= Asc("0") And intKeyCharASCValue <= Asc("9") Then
             'sets a subscript text output style as numbers are entered.
-            RTFBox.SelectionFont = New Font(RTFBox.Font.Name, m_SubscriptFontSize)
+            If m_SubscriptFont Is Nothing OrElse m_SubscriptFont.Name <> RTFBox.Font.Name OrElse m_SubscriptFont.Size <> m_SubscriptFontSize Then m_SubscriptFont = New Font(RTFBox.Font.Name, m_SubscriptFontSize)
+            RTFBox.SelectionFont = m_SubscriptFont
             RTFBox.SelectionCharOffset = m_SubscriptFontOffset
         Else
             'resets to normal text output font style
-            RTFBox.SelectionFont = New Font(RTFBox.Font.Name, txtTextBox.Font.Size)
+            If m_NormalFont Is Nothing OrElse m_NormalFont.Name <> RTFBox.Font.Name OrElse m_NormalFont.Size <> txtTextBox.Font.Size Then m_NormalFont = New Font(RTFBox.Font.Name, txtTextBox.Font.Size)
+            RTFBox.SelectionFont = m_NormalFont
             RTFBox.SelectionCharOffset = 0
         End If
     End Sub
@@ -366,6 +375,7 @@ Public Class ScriptTextBox
 
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
         Dim pt As Point
+        MyBase.OnResize(e)
         ' The control height is forced to the inner box height and the width follows the control,
         ' so the inner box always fills it.
         Me.Height = txtTextBox.Height
@@ -380,6 +390,7 @@ Public Class ScriptTextBox
     End Sub
 
     Protected Overrides Sub OnForeColorChanged(ByVal e As System.EventArgs)
+        MyBase.OnForeColorChanged(e)
         txtTextBox.ForeColor = MyBase.ForeColor
     End Sub
     Private Sub SubscriptTextBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
