@@ -128,7 +128,46 @@ Public Class ConverterTests
             Application.DoEvents()
             Assert.Equal("8", Main.txtCompoundGroup.Text)
             Assert.Equal(3, Answerer.Seen.Count)
+
+            Main.txtCompoundGroup.Text = "5x"
+            Main.txtBPat760.Focus()
+            Application.DoEvents()
+            Assert.Equal("5", Main.txtCompoundGroup.Text)
+            Assert.Equal(4, Answerer.Seen.Count)
+
+            Enter(Main.txtWeightMicrograms, "abc")
+            Main.txtWeightGrams.Focus()
+            Application.DoEvents()
+            Assert.Equal(5, Answerer.Seen.Count)
+            Assert.Same(Main.txtWeightMicrograms, Main.ActiveControl)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub CompoundClassDialogGivesTheChosenClassAndOpensWithNoneChosenYet()
+        Using Answerer As New DialogAnswerer(Sub(Dialog)
+                                                 Dim Classes As CompoundClass = CType(Dialog, CompoundClass)
+                                                 Assert.Equal("Selected", Classes.gpclass4.Text)
+                                                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Classes.lblClass6, {EventArgs.Empty})
+                                                 Classes.cmdOK.PerformClick()
+                                             End Sub)
+            Main.tbcConversions.SelectedTab = Main.tbPressTempBP
+            Application.DoEvents()
+            Main.cmdDisplayCompoundGroups.PerformClick()
+            Assert.Equal(1, Answerer.Seen.Count)
+        End Using
+        Assert.Equal("6", Main.txtCompoundGroup.Text)
+
+        CompoundClassSelected = 0
+        Dim Thrown As New List(Of Exception)
+        Dim Catcher As New Threading.ThreadExceptionEventHandler(Sub(sender, e) Thrown.Add(e.Exception))
+        AddHandler Application.ThreadException, Catcher
+        Using Classes As New CompoundClass
+            Classes.Show()
+            Assert.DoesNotContain(Classes.Controls.OfType(Of GroupBox)(), Function(Box) Box.Text = "Selected")
+        End Using
+        RemoveHandler Application.ThreadException, Catcher
+        Assert.Empty(Thrown)
     End Sub
 
     <Fact>

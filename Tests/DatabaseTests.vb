@@ -175,9 +175,12 @@ Public Class DatabaseTests
                                                  Listed = Density.lstCompoundDensityList.Items.Count
                                                  Density.lstCompoundDensityList.SelectedIndex = 0
                                                  Density.txtWeight.Focus()
-                                                 Density.txtWeight.Text = "10"
+                                                 Density.txtWeight.Text = "20 g"
                                                  Density.cmdCalc.PerformClick()
                                                  Volume = Density.txtVolume.Text
+                                                 Density.txtWeight.Text = "10"
+                                                 Density.cmdCalc.PerformClick()
+                                                 Volume &= "," & Density.txtVolume.Text
                                                  Density.chkCopyToWeight.Checked = True
                                                  Density.chkCopyToVolume.Checked = True
                                                  Density.cmdOK.PerformClick()
@@ -185,7 +188,7 @@ Public Class DatabaseTests
             Main.mnsListsDensityList.PerformClick()
         End Using
         Assert.Equal(2, Listed)
-        Assert.Equal("12.5", Volume)
+        Assert.Equal("25,12.5", Volume)
         Assert.Equal("10", Main.txtWeightGrams.Text)
         Assert.Equal("12.5", Main.txtVolumeMilliliters.Text)
         Assert.True(ConfigurationValuesToSave.IsCopyValueToVolume)

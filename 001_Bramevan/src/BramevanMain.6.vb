@@ -148,9 +148,9 @@ Partial Public Class BramevanMain
         Next
         UnitValue(CInt(CurrTextBox.Tag)).CurrentFocus = True
 
-        ' When this box is already first, nothing is reordered and the sub returns before the copy
-        ' menus are refreshed.
+        ' When this box is already first, nothing is reordered; the copy menus are still refreshed.
         If BPFocusOrderTag(1) = CurrTextBox.Tag Then
+            Gen_EditCopyToTempPressBP()
             Exit Sub
         ElseIf BPFocusOrderTag(2) = CurrTextBox.Tag Then
             ' When this box was second, the old first moves down to second and the third entry is
@@ -181,6 +181,7 @@ Partial Public Class BramevanMain
         txtAngleQuadrants.Validating, _
         txtAngleGrades.Validating, _
         txtAngleSigns.Validating, _
+        txtAngleCircles.Validating, _
         txtAngleRadians.Validating
 
         Gen_Validating_Routine(sender, e)
@@ -234,6 +235,7 @@ Partial Public Class BramevanMain
         txtLengthAngstroms.Validating, _
         txtLengthCentimeters.Validating, _
         txtLengthMiles.Validating, _
+        txtLengthKilometers.Validating, _
         txtLengthYards.Validating, _
         txtLengthFeet.Validating, _
         txtLengthInches.Validating, _
@@ -264,9 +266,12 @@ Partial Public Class BramevanMain
         txtSpeedMetersPerMinute.Validating, _
         txtSpeedCentimetersPerSecond.Validating, _
         txtSpeedMilesPerHour.Validating, _
+        txtSpeedKilometersPerHour.Validating, _
         txtSpeedFeetPerHour.Validating, _
         txtSpeedFeetPerMinute.Validating, _
         txtSpeedFeetPerSecond.Validating
+
+        Gen_Validating_Routine(sender, e)
 
     End Sub
     Private Sub Gen_Acceleration_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _
@@ -324,6 +329,7 @@ Partial Public Class BramevanMain
         txtWeightMilligrams.Validating, _
         txtWeightPounds.Validating, _
         txtWeightOunces.Validating, _
+        txtWeightMicrograms.Validating, _
         txtWeightStones.Validating, _
         txtWeightDrams.Validating, _
         txtWeightCarats.Validating, _
@@ -414,9 +420,10 @@ Partial Public Class BramevanMain
                 MessageBox.Show(msg, "BRAMEVAN Input Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 .txtCompoundGroup.Text = "1"
                 e.Cancel = True
-            ElseIf CInt(.txtCompoundGroup.Text) <> Val(.txtCompoundGroup.Text) Then
+            ElseIf Not IsNumeric(.txtCompoundGroup.Text) OrElse CInt(.txtCompoundGroup.Text) <> Val(.txtCompoundGroup.Text) Then
+                ' Text that Val reads only in part, such as "5x", is replaced by that number too.
                 MessageBox.Show(msg, "BRAMEVAN Input Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                .txtCompoundGroup.Text = CType(.txtCompoundGroup.Text, Integer).ToString
+                .txtCompoundGroup.Text = CInt(Val(.txtCompoundGroup.Text)).ToString
                 e.Cancel = True
             ElseIf CInt(.txtCompoundGroup.Text) < 1 Or CInt(.txtCompoundGroup.Text) > 8 Then
                 MessageBox.Show(msg, "BRAMEVAN Input Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -495,6 +502,7 @@ Partial Public Class BramevanMain
         txtLengthAngstroms.TextChanged, _
         txtLengthCentimeters.TextChanged, _
         txtLengthMiles.TextChanged, _
+        txtLengthKilometers.TextChanged, _
         txtLengthYards.TextChanged, _
         txtLengthFeet.TextChanged, _
         txtLengthInches.TextChanged, _
@@ -525,6 +533,7 @@ Partial Public Class BramevanMain
         txtSpeedMetersPerMinute.TextChanged, _
         txtSpeedCentimetersPerSecond.TextChanged, _
         txtSpeedMilesPerHour.TextChanged, _
+        txtSpeedKilometersPerHour.TextChanged, _
         txtSpeedFeetPerHour.TextChanged, _
         txtSpeedFeetPerMinute.TextChanged, _
         txtSpeedFeetPerSecond.TextChanged
@@ -587,6 +596,7 @@ Partial Public Class BramevanMain
         txtWeightMilligrams.TextChanged, _
         txtWeightPounds.TextChanged, _
         txtWeightOunces.TextChanged, _
+        txtWeightMicrograms.TextChanged, _
         txtWeightStones.TextChanged, _
         txtWeightDrams.TextChanged, _
         txtWeightCarats.TextChanged, _
@@ -654,6 +664,9 @@ Partial Public Class BramevanMain
         ' fill.
         e.Graphics.FillPie(WedgeBrush, MyRectangle, CSng(startAngle), CSng(sweepAngle))
         e.Graphics.DrawPie(MyPen, MyRectangleF, CSng(startAngle), CSng(sweepAngle))
+        MyPen.Dispose()
+        WedgeBrush.Dispose()
+        CircleBrush.Dispose()
 
 
     End Sub
@@ -1027,6 +1040,7 @@ Partial Public Class BramevanMain
                 ConfigurationValuesToSave.IsCopyValueToVolume = dlgDensity.chkCopyToVolume.Checked
             End If
         End With
+        dlgDensity.Dispose()
 
     End Sub
 

@@ -220,8 +220,8 @@ Partial Public Class BramevanMain
             ' This remembers the choice of the second option so the next calculation can fall back
             ' if that option disappears.
             If op365Plus1LeapYear.Checked = True Then SkipOption1 = True Else SkipOption1 = False
-            TestLargeValues()
         End If
+        TestLargeValues()
 
     End Sub
 

@@ -196,6 +196,7 @@ Partial Public Class BramevanMain
         ' ShowDialog blocks until the form closes. The choice comes back only through
         ' CompoundClassSelected.
         CompoundClass.ShowDialog()
+        CompoundClass.Dispose()
 
         'Put the selected compound Class back  into the Boiling Point window
         txtCompoundGroup.Text = CompoundClassSelected

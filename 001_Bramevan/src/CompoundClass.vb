@@ -90,9 +90,10 @@ Public Class CompoundClass
         Dim i As Integer
         For i = 0 To Me.Controls.Count - 1
             ' Only the group boxes carry Tags, "1" to "8" in the designer, so the box whose number
-            ' matches the current selection starts highlighted. If none matches,
-            ' TempCompClassSelected stays 0 until the user clicks a class.
-            If Me.Controls(i).Tag = CompoundClassSelected Then
+            ' matches the current selection starts highlighted. The buttons' empty Tags would equal
+            ' a class of 0. If none matches, TempCompClassSelected stays 0 until the user clicks a
+            ' class.
+            If TypeOf Me.Controls(i) Is GroupBox AndAlso Me.Controls(i).Tag = CompoundClassSelected Then
                 LabelGroupSelected(Me.Controls(i))
             End If
         Next

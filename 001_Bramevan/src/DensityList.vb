@@ -43,15 +43,15 @@ Public Class DensityList
 
         With Me
             ' Val gives 0 for blank or non-numeric text, so the results stay unchanged and
-            ' division by zero is avoided.
+            ' division by zero is avoided. The arithmetic reads the boxes with Val as well.
             If Val(.txtDensity.Text) = 0 Then Exit Sub
             If CurrentTextBox.Tag = 1 Then
                 If Val(.txtWeight.Text) = 0 Then Exit Sub
                 ' For example, 10 g at 0.8 g/mL gives 12.5 mL.
-                .txtVolume.Text = RoundToSigFig(.txtWeight.Text / .txtDensity.Text, 6)
+                .txtVolume.Text = RoundToSigFig(Val(.txtWeight.Text) / Val(.txtDensity.Text), 6)
             Else
                 If Val(.txtVolume.Text) = 0 Then Exit Sub
-                .txtWeight.Text = RoundToSigFig(.txtVolume.Text * .txtDensity.Text, 6)
+                .txtWeight.Text = RoundToSigFig(Val(.txtVolume.Text) * Val(.txtDensity.Text), 6)
             End If
         End With
     End Sub

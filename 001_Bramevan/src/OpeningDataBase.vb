@@ -45,6 +45,10 @@ Public Class OpeningDataBase
             ' The designer label is hidden, so this painted string is the visible message; a
             ' FormText change after showing appears only on the next repaint.
             .DrawString(m_FormText, titleFont, blackBrush, 50, 50)
+            rectPen.Dispose()
+            msgFont.Dispose()
+            titleFont.Dispose()
+            blackBrush.Dispose()
         End With
     End Sub
 
