@@ -94,16 +94,62 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub MaterialAddedAfterADeleteLeavesTheOthersAsTheyWere()
+        Using Answerer As New DialogAnswerer(Sub(Dialog)
+                                                 Dim List As MatListForm = CType(Dialog, MatListForm)
+                                                 List.lstMatList.SelectedIndex = List.lstMatList.FindStringExact("Hydrochloric acid")
+                                                 List.cmdDelete.PerformClick()
+                                                 List.cmdAdd.PerformClick()
+                                                 List.cmdOK.PerformClick()
+                                             End Sub, AddPropanol)
+            Main.mnsListsMaterialsList.PerformClick()
+            Assert.Equal(2, Answerer.Seen.Count)
+        End Using
+        Dim Stored As Dictionary(Of String, String) = ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName)
+        Assert.Equal("2-Propanol=0.786;Ethanol=0.8;Water=1", String.Join(";", Stored.OrderBy(Function(Pair) Pair.Key).Select(Function(Pair) Pair.Key & "=" & Pair.Value)))
+    End Sub
+
+    <Fact>
+    Public Sub ReplaceRenamesTheEditedMaterial()
+        Using Answerer As New DialogAnswerer(Sub(Dialog)
+                                                 Dim List As MatListForm = CType(Dialog, MatListForm)
+                                                 List.lstMatList.SelectedIndex = List.lstMatList.FindStringExact("Hydrochloric acid")
+                                                 Assert.Equal(3L, GlobalModule.PrimaryKeyValue)
+                                                 List.lstMatList.SelectedIndex = List.lstMatList.FindStringExact("Water")
+                                                 List.cmdEdit.PerformClick()
+                                                 List.cmdOK.PerformClick()
+                                             End Sub,
+                                             Sub(Dialog)
+                                                 Dim Edit As AddToMatListForm = CType(Dialog, AddToMatListForm)
+                                                 Edit.txtReaProName.Focus()
+                                                 Edit.txtReaProName.Text = "Dihydrogen oxide"
+                                                 Edit.txtAlphaName.Focus()
+                                                 Edit.txtAlphaName.Text = "Dihydrogen oxide"
+                                                 Edit.txtBP.Focus()
+                                                 Application.DoEvents()
+                                                 Edit.cmdRefreshDisplay.PerformClick()
+                                                 Edit.cmdReplace.PerformClick()
+                                             End Sub)
+            Main.mnsListsMaterialsList.PerformClick()
+            Assert.Equal(2, Answerer.Seen.Count)
+        End Using
+        Assert.False(GlobalModule.AddToMatListCancel)
+        Dim Stored As Dictionary(Of String, String) = ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName)
+        Assert.Equal("1", Stored("Dihydrogen oxide"))
+        Assert.Equal(3, Stored.Count)
+    End Sub
+
+    <Fact>
     Public Sub FirstMaterialIsAddedToTheShippedEmptyList()
         ConfigurationValuesToSave.DefaultDatabaseName = MakeMatList("Empty.cdb")
         Dim Selected As String = ""
-        Using Answerer As New DialogAnswerer(DialogAnswerer.Click("cmdAdd"), AddPropanol,
+        Using Answerer As New DialogAnswerer(DialogAnswerer.Click("cmdAdd"), DialogAnswerer.Click("cmdNo"), DialogAnswerer.Click("cmdAdd"), AddPropanol,
                                              Sub(Dialog)
                                                  Selected = CType(Dialog, MatListForm).lstMatList.Text
                                                  DialogAnswerer.Click("cmdOK")(Dialog)
                                              End Sub)
             Main.mnsListsMaterialsList.PerformClick()
-            Assert.Equal(3, Answerer.Seen.Count)
+            Assert.Equal(5, Answerer.Seen.Count)
         End Using
         Assert.Equal("Propanol, 2-", Selected)
         Assert.Equal("0.786", ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName)("2-Propanol"))

@@ -81,6 +81,28 @@ Public Class MaterialsListTests
         Assert.Equal(MatListUpdateType.EditMaterial, MatListUpdate_Type)
     End Sub
 
+    <Fact>
+    Public Sub EditInAFilteredListChangesTheSelectedMaterial()
+        Dim Data As DataSet = NewMatList("A", "B", "C")
+        GlobalModule.MatListDataSet = Data
+        GlobalModule.FilteredMatListDataView = New DataView(Data.Tables(0), "[Reactant Name] <> 'A'", "", DataViewRowState.CurrentRows)
+        GlobalModule.MatListFiltered = True
+        GlobalModule.GlobalMatListForm = New MatListForm
+        ConnectMatList()
+        GlobalMatListForm.lstMatList.SelectedIndex = 1
+        ClearPropertyValues()
+        With EditForm
+            .txtReaProName.Text = "C"
+            .txtAlphaName.Text = "C"
+            .txtDensConcWt.Text = "5"
+        End With
+        UpdatePropVariables()
+        OldReaProNameProp = "C"
+        MatListUpdate_Type = MatListUpdateType.EditMaterial
+        UpdateMatListData()
+        Assert.Equal("1,1,5", Densities(Data))
+    End Sub
+
     Private Shared Function ImportInto(ByVal Data As DataSet, ByVal ImportNames() As String, ByVal ParamArray Answers() As String) As DialogAnswerer
         OpenList(Data)
         ImportMatListDataset = NewMatList(ImportNames)

@@ -157,12 +157,15 @@ Module GlobalModule
         RowCount = dv.Count
         If RowCount = 0 Then
             ReaProNameExists = False
+            ' A new material has no record of its own, so an earlier lookup's alphabetic name must
+            ' not pass the clash check below.
+            If NewFormType = AddToMatListFormType.AddMaterial Then AlphaNameExistingRecord = Nothing
         Else
             ReaProNameExists = True
 
 
-            ' Only the first match is used. PrimaryKeyValue and AlphaNameExistingRecord keep these
-            ' values until a later lookup finds a match.
+            ' Only the first match is used. When editing, PrimaryKeyValue and AlphaNameExistingRecord
+            ' keep these values until a later lookup finds a match.
             PrimaryKeyValue = dv.Item(0).Item("PrimaryKey")
             AlphaNameExistingRecord = dv.Item(0).Item("Alpha Reactant Name")
 
@@ -451,20 +454,22 @@ Module GlobalModule
             MatListViewForm.BindingContext(MatListDataSet, "Materials List").Position = NewRowIndex
 
             'Set the primary key value
-            MatListDataSet.Tables("Materials List").Rows(NewRowIndex).Item("PrimaryKey") = NewRowIndex
+            drEdit = CType(MatListViewForm.BindingContext(MatListDataSet, "Materials List").Current, DataRowView).Row
+            drEdit.Item("PrimaryKey") = NewRowIndex
         Else
-            ' The list index is used directly as the table row index below, so list order must
-            ' match table row order. For a rename, the row is found by the existing record's
-            ' alphabetic name.
+            ' A list index is not a table row index once rows are deleted or the list is filtered,
+            ' so the row is taken from the selected item or, for a rename, found in the table by
+            ' the existing record's alphabetic name.
             If Trim(OldReaProNameProp) = Trim(ReaProNameProp) Then
                 NewRowIndex = MatListViewForm.lstMatList.SelectedIndex
+                drEdit = CType(MatListViewForm.lstMatList.SelectedItem, DataRowView).Row
             Else
-                NewRowIndex = MatListViewForm.lstMatList.FindString(AlphaNameExistingRecord)
+                NewRowIndex = MatListViewForm.lstMatList.FindStringExact(AlphaNameExistingRecord)
+                drEdit = MatListDataSet.Tables("Materials List").Select("[Alpha Reactant Name] = '" & FENNODEXSearchRoutines.HandleQuotes(AlphaNameExistingRecord) & "'")(0)
             End If
         End If
 
         MatListViewForm = Nothing
-        drEdit = MatListDataSet.Tables("Materials List").Rows(NewRowIndex)
         With drEdit
             drEdit.Item("Alpha Reactant Name") = EditForm.txtAlphaName.Text
             drEdit.Item("Reactant Name") = EditForm.txtReaProName.Text
@@ -542,14 +547,16 @@ Module GlobalModule
         End With
         ' Under Mono, lstMatList and the bound boxes miss the first row added to an empty list: the
         ' row's blank Dens Conc Wt breaks the DensConcWtFormProp binding as it becomes current, and
-        ' no later move of the position pushes its values. The refresh gives them the added row.
-        If MatListUpdate_Type = MatListUpdateType.AddMaterial Then CType(GlobalMatListForm.BindingContext(MatListDataSet.Tables("Materials List")), CurrencyManager).Refresh()
+        ' no later move of the position pushes its values. After a rename the selection does not
+        ' move either, and the bound name box would write the old name back when the list closes.
+        ' The refresh gives them the row's new values.
+        CType(GlobalMatListForm.BindingContext(MatListDataSet.Tables("Materials List")), CurrencyManager).Refresh()
         Move_N_P_MatListSelection(NewRowIndex)
     End Sub
     ''' <summary>
     ''' After a rename, the row is selected directly. Otherwise the index has not changed, so the
     ''' selection is stepped one place and back to make it change. On the last item the step goes
-    ''' backward, because Count would be out of range.
+    ''' backward, because Count would be out of range; an empty list is left as it is.
     ''' </summary>
     Sub Move_N_P_MatListSelection(ByVal intPosition As Integer)
         Dim MatListForm As ComboBox = GlobalMatListForm.lstMatList
@@ -558,6 +565,8 @@ Module GlobalModule
         If Not (Trim(OldReaProNameProp) = Trim(ReaProNameProp)) Then
 
             MatListForm.SelectedIndex = intPosition
+        ElseIf MatListForm.Items.Count = 0 Then
+
         Else
             If MatListForm.SelectedIndex = MatListForm.Items.Count - 1 Then
 
@@ -745,6 +754,8 @@ Module GlobalModule
             Cursor.Current = Cursors.Default
 
         Catch ex As Exception
+            ImportDatabaseWaitForm.Close()
+            Cursor.Current = Cursors.Default
 
             ' Message, CR, error number, CRLF, then the full exception text.
             Dim NewErr As String = ex.Message + Chr(13) + CStr(Err.Number) + Chr(13) + Chr(10) + ex.ToString
@@ -754,20 +765,23 @@ Module GlobalModule
     End Sub
     ''' <summary>
     ''' Copies every column of the materials table by name, so the source row must contain each of
-    ''' those columns. A missing column stops the copy at that point and shows the error.
+    ''' those columns. A missing column puts the row back as it was and stops the import, whose
+    ''' Catch shows the error.
     ''' </summary>
     Private Sub FillRows(ByVal NewRow As DataRow, ByVal ExistingRow As DataRow)
 
         Try
             Dim column As DataColumn
+            NewRow.BeginEdit()
             For Each column In MatListDataSet.Tables(0).Columns
                 NewRow.Item(column.ToString()) = ExistingRow.Item(column.ToString())
             Next column
+            NewRow.EndEdit()
 
         Catch ex As Exception
 
-            Dim NewErr As String = ex.Message + Chr(13) + CStr(Err.Number) + Chr(13) + Chr(10) + ex.ToString
-            MessageBox.Show(NewErr)
+            NewRow.CancelEdit()
+            Throw
         End Try
 
     End Sub

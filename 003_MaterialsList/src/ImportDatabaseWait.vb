@@ -34,6 +34,10 @@ Public Class ImportDatabaseWait
         Dim myBrush2 As New SolidBrush(Color.Black)
 
         graphicsObj.DrawString(m_FormText, NewFont, myBrush2, 50.0F, 50.0F)
+        myPen.Dispose()
+        NormalFont.Dispose()
+        NewFont.Dispose()
+        myBrush2.Dispose()
 
     End Sub
 

@@ -237,7 +237,7 @@ Public Class MatListForm
     Private Sub lstMatList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstMatList.SelectedIndexChanged
 
         AlphaReaProName = Me.lstMatList.Text
-        PrimaryKeyValue = Val(Me.lstMatList.ValueMember)
+        PrimaryKeyValue = Val(Convert.ToString(Me.lstMatList.SelectedValue))
 
     End Sub
 
@@ -415,8 +415,10 @@ Public Class MatListForm
 
             ' Moving the selection away and back leaves the same item selected but raises
             ' SelectedIndexChanged twice. On the last item it steps back first so the index never
-            ' passes Count - 1.
-            If .SelectedIndex = (.Items.Count - 1) Then
+            ' passes Count - 1. An empty list has nothing to move.
+            If .Items.Count = 0 Then
+
+            ElseIf .SelectedIndex = (.Items.Count - 1) Then
 
                 .SelectedIndex = (.SelectedIndex - 1)
                 .SelectedIndex = (.SelectedIndex + 1)

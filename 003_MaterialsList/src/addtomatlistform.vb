@@ -56,13 +56,13 @@ Public Class AddToMatListForm
         MatListDataChanged = True
 
         ' Passing sender through means cmdNo_Click sees cmdYes as the sender and sets
-        ' AddToMatListCancel to False, so a Yes is not reported as a cancel.
+        ' AddToMatListCancel to False, so a Yes is not reported as a cancel; Replace does the same.
         cmdNo_Click(sender, e)
 
     End Sub
 
     Public Sub cmdNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNo.Click
-        If sender Is cmdYes Then
+        If sender Is cmdYes OrElse sender Is cmdReplace Then
             AddToMatListCancel = False
         Else
             AddToMatListCancel = True
