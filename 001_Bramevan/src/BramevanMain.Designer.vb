@@ -1038,9 +1038,9 @@ Partial Class BramevanMain
         Me.lblzAreaSqYd.AutoSize = True
         Me.lblzAreaSqYd.Location = New System.Drawing.Point(329, 23)
         Me.lblzAreaSqYd.Name = "lblzAreaSqYd"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeEnergyToPressureTabs()
+        InitializePressureToVolumeTabs()
+        InitializeWeightTabAndForm()
     End Sub
 
 End Class

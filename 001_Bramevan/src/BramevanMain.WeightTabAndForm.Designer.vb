@@ -2,7 +2,7 @@ Partial Public Class BramevanMain
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeWeightTabAndForm()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BramevanMain))
         'tbWeight
         Me.tbWeight.Controls.Add(Me.txtWeightOunces)
