@@ -59,7 +59,7 @@ Partial Public Class BramevanMain
     Friend WithEvents lblzPowerErgsPerSecond As System.Windows.Forms.Label
     Friend WithEvents lblzPowerKilocaloriesPerHour As System.Windows.Forms.Label
     Friend WithEvents lblzPowerCaloriesPerMinute As System.Windows.Forms.Label
-    Friend WithEvents lblzCaloriesPerHour As System.Windows.Forms.Label
+    Friend WithEvents lblzPowerCaloriesPerHour As System.Windows.Forms.Label
     Friend WithEvents lblzPowerHorsepower As System.Windows.Forms.Label
     Friend WithEvents lblzPowerFootPoundsPerMinute As System.Windows.Forms.Label
     Friend WithEvents lblzPowerBTUsPerMinute As System.Windows.Forms.Label
@@ -68,12 +68,7 @@ Partial Public Class BramevanMain
     Friend WithEvents txtPowerErgsPerSecond As System.Windows.Forms.TextBox
     Friend WithEvents txtPowerKilocaloriesPerHour As System.Windows.Forms.TextBox
     Friend WithEvents txtPowerCaloriesPerMinute As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' Despite its lblz prefix, this field is declared as a TextBox rather than a Label, so the
-    ''' text, selection and edit members of TextBox apply to it. The Label for this row is
-    ''' lblzCaloriesPerHour, declared further up without the Power part in its name.
-    ''' </summary>
-    Friend WithEvents lblzPowerCaloriesPerHour As System.Windows.Forms.TextBox
+    Friend WithEvents txtPowerCaloriesPerHour As System.Windows.Forms.TextBox
     Friend WithEvents txtPowerHorsepower As System.Windows.Forms.TextBox
     Friend WithEvents txtPowerFootPoundsPerMinute As System.Windows.Forms.TextBox
     Friend WithEvents txtPowerBTUsPerMinute As System.Windows.Forms.TextBox

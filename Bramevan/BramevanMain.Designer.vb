@@ -130,7 +130,7 @@ Partial Class BramevanMain
         Me.lblzLengthNanometers = New System.Windows.Forms.Label
         Me.lblzLengthAngstroms = New System.Windows.Forms.Label
         Me.lblzLengthCentimeters = New System.Windows.Forms.Label
-        Me.lblzLengthLilometers = New System.Windows.Forms.Label
+        Me.lblzLengthKilometers = New System.Windows.Forms.Label
         Me.lblzLengthMiles = New System.Windows.Forms.Label
         Me.lblzLengthYards = New System.Windows.Forms.Label
         Me.lblzLengthFeet = New System.Windows.Forms.Label
@@ -146,7 +146,7 @@ Partial Class BramevanMain
         Me.txtPowerErgsPerSecond = New System.Windows.Forms.TextBox
         Me.txtPowerKilocaloriesPerHour = New System.Windows.Forms.TextBox
         Me.txtPowerCaloriesPerMinute = New System.Windows.Forms.TextBox
-        Me.lblzPowerCaloriesPerHour = New System.Windows.Forms.TextBox
+        Me.txtPowerCaloriesPerHour = New System.Windows.Forms.TextBox
         Me.txtPowerHorsepower = New System.Windows.Forms.TextBox
         Me.txtPowerFootPoundsPerMinute = New System.Windows.Forms.TextBox
         Me.txtPowerBTUsPerMinute = New System.Windows.Forms.TextBox
@@ -158,7 +158,7 @@ Partial Class BramevanMain
         Me.lblzPowerErgsPerSecond = New System.Windows.Forms.Label
         Me.lblzPowerKilocaloriesPerHour = New System.Windows.Forms.Label
         Me.lblzPowerCaloriesPerMinute = New System.Windows.Forms.Label
-        Me.lblzCaloriesPerHour = New System.Windows.Forms.Label
+        Me.lblzPowerCaloriesPerHour = New System.Windows.Forms.Label
         Me.lblzPowerHorsepower = New System.Windows.Forms.Label
         Me.lblzPowerFootPoundsPerMinute = New System.Windows.Forms.Label
         Me.lblzPowerBTUsPerMinute = New System.Windows.Forms.Label
@@ -294,7 +294,7 @@ Partial Class BramevanMain
         Me.lblzVolumeQuarts = New System.Windows.Forms.Label
         Me.lblzVolumePints = New System.Windows.Forms.Label
         Me.lblzVolumeCups = New System.Windows.Forms.Label
-        Me.lblzVolumeTablepoons = New System.Windows.Forms.Label
+        Me.lblzVolumeTablespoons = New System.Windows.Forms.Label
         Me.lblzVolumeTeaspoons = New System.Windows.Forms.Label
         Me.lblzVolumeDrops = New System.Windows.Forms.Label
         Me.tbWeight = New System.Windows.Forms.TabPage

@@ -17,7 +17,7 @@ Partial Class BramevanMain
     Friend WithEvents lblzLengthNanometers As System.Windows.Forms.Label
     Friend WithEvents lblzLengthAngstroms As System.Windows.Forms.Label
     Friend WithEvents lblzLengthCentimeters As System.Windows.Forms.Label
-    Friend WithEvents lblzLengthLilometers As System.Windows.Forms.Label
+    Friend WithEvents lblzLengthKilometers As System.Windows.Forms.Label
     Friend WithEvents lblzLengthMiles As System.Windows.Forms.Label
     Friend WithEvents lblzLengthYards As System.Windows.Forms.Label
     Friend WithEvents lblzLengthFeet As System.Windows.Forms.Label

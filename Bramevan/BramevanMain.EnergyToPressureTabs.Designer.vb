@@ -310,7 +310,7 @@ Partial Class BramevanMain
         Me.tbLength.Controls.Add(Me.lblzLengthNanometers)
         Me.tbLength.Controls.Add(Me.lblzLengthAngstroms)
         Me.tbLength.Controls.Add(Me.lblzLengthCentimeters)
-        Me.tbLength.Controls.Add(Me.lblzLengthLilometers)
+        Me.tbLength.Controls.Add(Me.lblzLengthKilometers)
         Me.tbLength.Controls.Add(Me.lblzLengthMiles)
         Me.tbLength.Controls.Add(Me.lblzLengthYards)
         Me.tbLength.Controls.Add(Me.lblzLengthFeet)
@@ -493,14 +493,14 @@ Partial Class BramevanMain
         Me.lblzLengthCentimeters.TabIndex = 86
         Me.lblzLengthCentimeters.Text = "Centimeters"
         '
-        'lblzLengthLilometers
+        'lblzLengthKilometers
         '
-        Me.lblzLengthLilometers.AutoSize = True
-        Me.lblzLengthLilometers.Location = New System.Drawing.Point(211, 81)
-        Me.lblzLengthLilometers.Name = "lblzLengthLilometers"
-        Me.lblzLengthLilometers.Size = New System.Drawing.Size(55, 13)
-        Me.lblzLengthLilometers.TabIndex = 85
-        Me.lblzLengthLilometers.Text = "Kilometers"
+        Me.lblzLengthKilometers.AutoSize = True
+        Me.lblzLengthKilometers.Location = New System.Drawing.Point(211, 81)
+        Me.lblzLengthKilometers.Name = "lblzLengthKilometers"
+        Me.lblzLengthKilometers.Size = New System.Drawing.Size(55, 13)
+        Me.lblzLengthKilometers.TabIndex = 85
+        Me.lblzLengthKilometers.Text = "Kilometers"
         '
         'lblzLengthMiles
         '
@@ -558,7 +558,7 @@ Partial Class BramevanMain
         Me.tbPower.Controls.Add(Me.txtPowerErgsPerSecond)
         Me.tbPower.Controls.Add(Me.txtPowerKilocaloriesPerHour)
         Me.tbPower.Controls.Add(Me.txtPowerCaloriesPerMinute)
-        Me.tbPower.Controls.Add(Me.lblzPowerCaloriesPerHour)
+        Me.tbPower.Controls.Add(Me.txtPowerCaloriesPerHour)
         Me.tbPower.Controls.Add(Me.txtPowerHorsepower)
         Me.tbPower.Controls.Add(Me.txtPowerFootPoundsPerMinute)
         Me.tbPower.Controls.Add(Me.txtPowerBTUsPerMinute)
@@ -570,7 +570,7 @@ Partial Class BramevanMain
         Me.tbPower.Controls.Add(Me.lblzPowerErgsPerSecond)
         Me.tbPower.Controls.Add(Me.lblzPowerKilocaloriesPerHour)
         Me.tbPower.Controls.Add(Me.lblzPowerCaloriesPerMinute)
-        Me.tbPower.Controls.Add(Me.lblzCaloriesPerHour)
+        Me.tbPower.Controls.Add(Me.lblzPowerCaloriesPerHour)
         Me.tbPower.Controls.Add(Me.lblzPowerHorsepower)
         Me.tbPower.Controls.Add(Me.lblzPowerFootPoundsPerMinute)
         Me.tbPower.Controls.Add(Me.lblzPowerBTUsPerMinute)
@@ -658,13 +658,13 @@ Partial Class BramevanMain
         Me.txtPowerCaloriesPerMinute.TabIndex = 5
         Me.txtPowerCaloriesPerMinute.Tag = "51"
         '
-        'lblzPowerCaloriesPerHour
+        'txtPowerCaloriesPerHour
         '
-        Me.lblzPowerCaloriesPerHour.Location = New System.Drawing.Point(95, 97)
-        Me.lblzPowerCaloriesPerHour.Name = "lblzPowerCaloriesPerHour"
-        Me.lblzPowerCaloriesPerHour.Size = New System.Drawing.Size(100, 20)
-        Me.lblzPowerCaloriesPerHour.TabIndex = 4
-        Me.lblzPowerCaloriesPerHour.Tag = "50"
+        Me.txtPowerCaloriesPerHour.Location = New System.Drawing.Point(95, 97)
+        Me.txtPowerCaloriesPerHour.Name = "txtPowerCaloriesPerHour"
+        Me.txtPowerCaloriesPerHour.Size = New System.Drawing.Size(100, 20)
+        Me.txtPowerCaloriesPerHour.TabIndex = 4
+        Me.txtPowerCaloriesPerHour.Tag = "50"
         '
         'txtPowerHorsepower
         '
@@ -761,14 +761,14 @@ Partial Class BramevanMain
         Me.lblzPowerCaloriesPerMinute.TabIndex = 111
         Me.lblzPowerCaloriesPerMinute.Text = "Calories/Minute"
         '
-        'lblzCaloriesPerHour
+        'lblzPowerCaloriesPerHour
         '
-        Me.lblzCaloriesPerHour.AutoSize = True
-        Me.lblzCaloriesPerHour.Location = New System.Drawing.Point(92, 81)
-        Me.lblzCaloriesPerHour.Name = "lblzCaloriesPerHour"
-        Me.lblzCaloriesPerHour.Size = New System.Drawing.Size(72, 13)
-        Me.lblzCaloriesPerHour.TabIndex = 110
-        Me.lblzCaloriesPerHour.Text = "Calories/Hour"
+        Me.lblzPowerCaloriesPerHour.AutoSize = True
+        Me.lblzPowerCaloriesPerHour.Location = New System.Drawing.Point(92, 81)
+        Me.lblzPowerCaloriesPerHour.Name = "lblzPowerCaloriesPerHour"
+        Me.lblzPowerCaloriesPerHour.Size = New System.Drawing.Size(72, 13)
+        Me.lblzPowerCaloriesPerHour.TabIndex = 110
+        Me.lblzPowerCaloriesPerHour.Text = "Calories/Hour"
         '
         'lblzPowerHorsepower
         '

@@ -164,7 +164,7 @@ Partial Public Class BramevanMain
     Private Sub Gen_Power_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPowerKilowatts.Enter, txtPowerWatts.Enter, _
         txtPowerKilocaloriesPerMinute.Enter, txtPowerJoulesPerSecond.Enter, txtPowerErgsPerSecond.Enter, _
         txtPowerKilocaloriesPerHour.Enter, txtPowerCaloriesPerMinute.Enter, txtPowerHorsepower.Enter, txtPowerFootPoundsPerMinute.Enter, txtPowerBTUsPerMinute.Enter, _
-        txtPowerBTUsPerHour.Enter, lblzPowerCaloriesPerHour.Enter
+        txtPowerBTUsPerHour.Enter, txtPowerCaloriesPerHour.Enter
 
         ' Each power box's Tag must be an integer from PowerMinTag to PowerMaxTag for this index
         ' to work.

@@ -769,7 +769,7 @@ Partial Class BramevanMain
         Me.tbVolume.Controls.Add(Me.lblzVolumeQuarts)
         Me.tbVolume.Controls.Add(Me.lblzVolumePints)
         Me.tbVolume.Controls.Add(Me.lblzVolumeCups)
-        Me.tbVolume.Controls.Add(Me.lblzVolumeTablepoons)
+        Me.tbVolume.Controls.Add(Me.lblzVolumeTablespoons)
         Me.tbVolume.Controls.Add(Me.lblzVolumeTeaspoons)
         Me.tbVolume.Controls.Add(Me.lblzVolumeDrops)
         Me.tbVolume.Location = New System.Drawing.Point(4, 22)
@@ -1044,14 +1044,14 @@ Partial Class BramevanMain
         Me.lblzVolumeCups.TabIndex = 135
         Me.lblzVolumeCups.Text = "Cups"
         '
-        'lblzVolumeTablepoons
+        'lblzVolumeTablespoons
         '
-        Me.lblzVolumeTablepoons.AutoSize = True
-        Me.lblzVolumeTablepoons.Location = New System.Drawing.Point(329, 23)
-        Me.lblzVolumeTablepoons.Name = "lblzVolumeTablepoons"
-        Me.lblzVolumeTablepoons.Size = New System.Drawing.Size(68, 13)
-        Me.lblzVolumeTablepoons.TabIndex = 134
-        Me.lblzVolumeTablepoons.Text = "Tablespoons"
+        Me.lblzVolumeTablespoons.AutoSize = True
+        Me.lblzVolumeTablespoons.Location = New System.Drawing.Point(329, 23)
+        Me.lblzVolumeTablespoons.Name = "lblzVolumeTablespoons"
+        Me.lblzVolumeTablespoons.Size = New System.Drawing.Size(68, 13)
+        Me.lblzVolumeTablespoons.TabIndex = 134
+        Me.lblzVolumeTablespoons.Text = "Tablespoons"
         '
         'lblzVolumeTeaspoons
         '

@@ -256,7 +256,7 @@ Partial Public Class BramevanMain
         txtPowerFootPoundsPerMinute.Validating, _
         txtPowerBTUsPerMinute.Validating, _
         txtPowerBTUsPerHour.Validating, _
-        lblzPowerCaloriesPerHour.Validating
+        txtPowerCaloriesPerHour.Validating
 
         Gen_Validating_Routine(sender, e)
 
@@ -523,7 +523,7 @@ Partial Public Class BramevanMain
         txtPowerFootPoundsPerMinute.TextChanged, _
         txtPowerBTUsPerMinute.TextChanged, _
         txtPowerBTUsPerHour.TextChanged, _
-        lblzPowerCaloriesPerHour.TextChanged
+        txtPowerCaloriesPerHour.TextChanged
 
         Bramevan.ErrorSetFlag = False
 

@@ -9,7 +9,7 @@ Partial Class BramevanMain
     Friend WithEvents lblzVolumeQuarts As System.Windows.Forms.Label
     Friend WithEvents lblzVolumePints As System.Windows.Forms.Label
     Friend WithEvents lblzVolumeCups As System.Windows.Forms.Label
-    Friend WithEvents lblzVolumeTablepoons As System.Windows.Forms.Label
+    Friend WithEvents lblzVolumeTablespoons As System.Windows.Forms.Label
     Friend WithEvents lblzVolumeTeaspoons As System.Windows.Forms.Label
     Friend WithEvents lblzVolumeDrops As System.Windows.Forms.Label
     Friend WithEvents txtVolumeCubicInches As System.Windows.Forms.TextBox

@@ -183,7 +183,7 @@ Public Class ConverterTests
 
     <Fact>
     Public Sub CaloriesPerHourBoxConverts()
-        Enter(Main.lblzPowerCaloriesPerHour, "3600")
+        Enter(Main.txtPowerCaloriesPerHour, "3600")
         Main.cmdCalcPower.PerformClick()
         Assert.Equal("60", Main.txtPowerCaloriesPerMinute.Text)
         Assert.Equal("4.184", Main.txtPowerWatts.Text)
