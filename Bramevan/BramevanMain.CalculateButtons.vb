@@ -321,7 +321,7 @@ Partial Public Class BramevanMain
             ' Reset here because the loop below adds to it for each of the three entries that are
             ' zero.
             NoOfZeros = 0
-            For Cnt = 66 To 68
+            For Cnt = BPMinTag To BPMaxTag
                 CalcBP_SetZerosTag(NoOfZeros, ZeroTag, Cnt)
             Next Cnt
             ' With more than one unknown there is nothing to solve, so the click does nothing.

@@ -392,14 +392,13 @@ Partial Public Class BramevanMain
         txtBPat760.Validating
 
         Gen_Validating_Routine(sender, e) 'performing basic validation operation
-        Dim txtDummy As New System.Windows.Forms.TextBox
-        txtDummy = CType(sender, System.Windows.Forms.TextBox)
+        Dim BPBox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
         ' Dispatch is by the Name string, so renaming any of these controls silently drops its
         ' extra check.
-        If txtDummy.Name = "txtBPat760" Or txtDummy.Name = "txtBPatPressure" Then
+        If BPBox.Name = "txtBPat760" Or BPBox.Name = "txtBPatPressure" Then
             Temp_Validating_Routine(sender, e)
         End If
-        If txtDummy.Name = "txtBPPressure" Then
+        If BPBox.Name = "txtBPPressure" Then
             Pressure_Validating_Routine(sender, e)
         End If
 
@@ -773,8 +772,6 @@ Partial Public Class BramevanMain
     ''' </summary>
     Private Sub mnsEditExpFloatingPt_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnsEditExpFloatingPt.Click
 
-        Dim DummyValue As Double
-
         ' When the active control is not a text box, the form-level CurrTextBox from the last
         ' Enter event is used instead.
         If TypeOf ActiveControl Is TextBox Then
@@ -790,12 +787,11 @@ Partial Public Class BramevanMain
             If ConvertLargeValues(CurrTextBox.Text) = "Error" Then Exit Sub
             CurrTextBox.Text = ConvertLargeValues(CurrTextBox.Text)
         Else
-            DummyValue = Val(CurrTextBox.Text)
             ' The three sections cover positive, negative and zero values. For example, 12345
             ' becomes "1.2345e04", -0.00052 becomes "-5.2e-04", and 0 stays "0". Val stops at the
             ' first character that is not part of a number, so text that does not start with a
             ' number ends up as "0".
-            CurrTextBox.Text = DummyValue.ToString("0.0####e00;-0.0####e00;0")
+            CurrTextBox.Text = Val(CurrTextBox.Text).ToString("0.0####e00;-0.0####e00;0")
         End If
 
     End Sub
@@ -946,15 +942,7 @@ Partial Public Class BramevanMain
 
             .daOleDbMatList.Fill(.DsMatList1, "Materials List")
 
-            Dim mnu As New dsMatList
-            Dim dt As New DataTable
-            Dim dv As DataView
-
-            dt = .DsMatList1.Tables(0)
-            dv = New DataView(dt)
-
-            mnu = .DsMatList1
-            MainFormUseListClick(mnu, False)
+            MainFormUseListClick(.DsMatList1, False)
         End With
 
     End Sub
@@ -985,24 +973,13 @@ Partial Public Class BramevanMain
 
             .daOleDbMatList.Fill(.DsMatList1, "Materials List")
 
-            Dim mnu As New dsMatList
-            Dim dt As New DataTable
-            Dim dv As DataView
-
-            dt = .DsMatList1.Tables(0)
-            dv = New DataView(dt)
-
-            Dim vfs As New FENNODEX201.SearchRoutinesClass
             'Developing DataView to colect and sort compound records
-            mnu = .DsMatList1
+            Dim dv As New DataView(.DsMatList1.Tables(0))
 
-            Dim dvFilter As String
             ' Keeps only records whose Dens Conc Wt is zero and whose Density field is not empty.
             ' Column names containing spaces must be bracketed in a RowFilter.
-            dvFilter = "[Dens Conc Wt] = 0 AND NOT [Density] like ''"
-
             'Sorting previse against values in table
-            dv.RowFilter = dvFilter
+            dv.RowFilter = "[Dens Conc Wt] = 0 AND NOT [Density] like ''"
             dv.Sort = "Alpha Reactant Name"
 
             dlgDensity.lstCompoundDensityList.DataSource = dv
