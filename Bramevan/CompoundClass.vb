@@ -111,10 +111,7 @@ Public Class CompoundClass
     ''' </summary>
     Private Sub Gen_Class_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gpClass1.Click, gpclass2.Click, gpclass3.Click, _
     gpclass4.Click, gpclass5.Click, gpclass6.Click, gpclass7.Click, gpclass8.Click
-        Dim x As New GroupBox
-        x = sender
-
-        LabelGroupSelected(x)
+        LabelGroupSelected(sender)
 
 
     End Sub
@@ -123,16 +120,10 @@ Public Class CompoundClass
     ''' The label covers part of its group box and takes those clicks, so each label forwards the
     ''' click to its parent box. Each label's parent is its box, as set in the designer.
     ''' </summary>
-    Private Sub lblClass1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblClass1.Click, lblClass2.Click, lblClass3.Click, _
+    Private Sub Gen_Label_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblClass1.Click, lblClass2.Click, lblClass3.Click, _
     lblClass4.Click, lblClass5.Click, lblClass6.Click, lblClass7.Click, lblClass8.Click
 
-        Dim x As New Label
-        Dim p As New GroupBox
-
-        x = sender
-        p = x.Parent
-
-        LabelGroupSelected(p)
+        LabelGroupSelected(CType(sender, Label).Parent)
 
 
     End Sub
@@ -161,7 +152,6 @@ Public Class CompoundClass
     End Sub
 
     Private Sub cmdHelpOnCompClasses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHelpOnCompClasses.Click
-        Dim Filenamehelp As String = Application.StartupPath + "BramevanDisplay_Compound_Groups.htm"
         ' Opens that topic inside the application's help file.
         Help.ShowHelp(Me, BramevanHelpfile, HelpNavigator.Topic, "BramevanDisplay_Compound_Groups.htm")
 

@@ -19,7 +19,7 @@ Public Class DensityList
     Private Sub Gen_TextBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWeight.Enter, txtVolume.Enter
         lblInputVolume.Visible = False
         lblInputWeight.Visible = False
-        CurrentTextBox = (DirectCast(sender, TextBox))
+        CurrentTextBox = DirectCast(sender, TextBox)
         ' Tag holds the designer strings "1" for weight and "2" for volume, and the integer
         ' comparison relies on implicit conversion.
         If CurrentTextBox.Tag = 1 Then

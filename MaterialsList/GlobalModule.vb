@@ -143,9 +143,7 @@ Module GlobalModule
         Dim AlphaMsg As String
         Dim IsAlphaNameBeingChanged As Boolean
         Dim MatListViewForm As MatListForm = GlobalMatListForm
-        Dim TempDataTable As DataTable = New DataTable
-        TempDataTable = MatListDataSet.Tables(0)
-        Dim dv = New DataView(TempDataTable)
+        Dim dv = New DataView(MatListDataSet.Tables(0))
         Dim Filter As String
         Dim RowCount As Long
 
@@ -171,11 +169,11 @@ Module GlobalModule
 
         End If
 
-        Dim AlphaNamePeriod As String
+        Dim AlphaName As String
         'Alpha Name change and verification
         'Note Filter and RowCount still apply to existing records in the Materials List
-        AlphaNamePeriod = EditForm.txtAlphaName.Text
-        Filter = FENNODEXSearchRoutines.HandleQuotes(AlphaNamePeriod)
+        AlphaName = EditForm.txtAlphaName.Text
+        Filter = FENNODEXSearchRoutines.HandleQuotes(AlphaName)
 
         Filter = "[Alpha Reactant Name] = '" & Filter & "'"
         dv.RowFilter = Filter
@@ -185,11 +183,11 @@ Module GlobalModule
 
 
 
-        If AlphaNamePeriod IsNot Nothing Then
+        If AlphaName IsNot Nothing Then
 
             ' A clash is reported only when the alphabetic name belongs to a record other than the
             ' one matched by Reactant Name, so an edit may keep its own alphabetic name.
-            If Not (RowCount = 0) And Not (AlphaNameExistingRecord = AlphaNamePeriod.Trim()) Then
+            If Not (RowCount = 0) And Not (AlphaNameExistingRecord = AlphaName.Trim()) Then
 
                 AlphaMsg = "The Alphabetic Name " & EditForm.txtAlphaName.Text & " exists. Use a different Alphabetic Name."
                 MessageBox.Show(AlphaMsg, "Galridex Materials List", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -559,25 +557,25 @@ Module GlobalModule
     ''' backward, because Count would be out of range; an empty list is left as it is.
     ''' </summary>
     Sub Move_N_P_MatListSelection(ByVal intPosition As Integer)
-        Dim MatListForm As ComboBox = GlobalMatListForm.lstMatList
+        Dim MatListComboBox As ComboBox = GlobalMatListForm.lstMatList
 
 
         If Not (Trim(OldReaProNameProp) = Trim(ReaProNameProp)) Then
 
-            MatListForm.SelectedIndex = intPosition
-        ElseIf MatListForm.Items.Count = 0 Then
+            MatListComboBox.SelectedIndex = intPosition
+        ElseIf MatListComboBox.Items.Count = 0 Then
 
         Else
-            If MatListForm.SelectedIndex = MatListForm.Items.Count - 1 Then
+            If MatListComboBox.SelectedIndex = MatListComboBox.Items.Count - 1 Then
 
-                With MatListForm
+                With MatListComboBox
                     .SelectedIndex -= 1
                     .SelectedIndex += 1
 
                 End With
 
             Else
-                With MatListForm
+                With MatListComboBox
 
                     .SelectedIndex += 1
                     .SelectedIndex -= 1

@@ -436,7 +436,7 @@ Public Class MatListForm
 
     Private Sub cmdDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
 
-        Dim MatListTable As New DataTable
+        Dim MatListTable As DataTable
         Dim RowCount As Long
         Dim MatListTableView As DataView
         Dim RowFilter As String
