@@ -590,7 +590,7 @@ Public Class MolWtCtrl
         Dim strCh1 As String 'First letter of each word in the molecular formula
         Dim strCh2 As String 'Second letter of each word in the molecular formula
         Const NonAATokens As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ" 'Holds all the non amino acid letters
-        Dim intSubscriptLen As Integer
+        Dim intAtomIndex As Integer
         'Check if the first letter in the molecular formula, after any leading spaces, is non ambiguous. Solves problem of Cal Molecular weight and interpretation of AA string
         If Len(LTrim(strMolecularFormula)) > 0 AndAlso (Asc(Left(LTrim(strMolecularFormula), 1)) >= 48 And Asc(Left(LTrim(strMolecularFormula), 1)) <= 57) Then
             CalcMolecularWeight = 0.1
@@ -1769,13 +1769,13 @@ NOAA:                   strMolecularFormula = strOutputMolFormula & Mid(strMolec
                     If intLenAtom = 2 Then
                         strAmbAtomsInterpretation = strAmbAtomsInterpretation & Chr(34) & (strAtom(intAtomCount - 1)) & Chr(34)
                     Else
-                        Dim NewP As String
+                        Dim strCapitalCh2 As String
                         ' Subtracting 32 from the ASCII code turns the lowercase second letter
                         ' into its capital. Only a lowercase second letter can reach an ambiguous
                         ' branch. Example: "co" read as two atoms is reported as "CO", the atom
                         ' "C" followed by "O".
-                        NewP = CStr(Chr(Asc(strCh2) - 32))
-                        strAmbAtomsInterpretation = strAmbAtomsInterpretation & Chr(34) & (strAtom(intAtomCount - 1)) & NewP & Chr(34)
+                        strCapitalCh2 = Chr(Asc(strCh2) - 32)
+                        strAmbAtomsInterpretation = strAmbAtomsInterpretation & Chr(34) & (strAtom(intAtomCount - 1)) & strCapitalCh2 & Chr(34)
                     End If
                 End If
                 ' blInterprete is reset for every token, so a report is made only for the pair
@@ -1783,16 +1783,16 @@ NOAA:                   strMolecularFormula = strOutputMolFormula & Mid(strMolec
                 blInterprete = False
                 'The following statement redefines intCount so that the next element
                 'in the molecular formula can be accessed
-                intSubscriptLen = intAtomCount - 1
+                intAtomIndex = intAtomCount - 1
                 ' For an atom this stores its weight in its own slot. After a subscript it
                 ' rewrites the same value into the preceding atom's slot.
-                sngAtomWt(intSubscriptLen) = dblAtomWt
-                ' This is the assignment that attaches a subscript to its atom: intSubscriptLen is
+                sngAtomWt(intAtomIndex) = dblAtomWt
+                ' This is the assignment that attaches a subscript to its atom: intAtomIndex is
                 ' intAtomCount - 1, the atom just before the digits. For atom tokens it resets the
                 ' new atom's entry to the default "1". Only entries below NoOfAtoms are
                 ' meaningful, because a trailing subscript also leaves a value in the slot past
                 ' the last atom.
-                intSubscript(intSubscriptLen) = strSubscript
+                intSubscript(intAtomIndex) = strSubscript
                 ' This moves past the one or two letters just consumed. The subscript branch has
                 ' already moved intCount itself.
                 intCount = intCount + intLenAtom
