@@ -181,7 +181,7 @@ Partial Public Class BramevanMain
         Next Cnt1
 
         ' Below one year, leap days cannot apply, so only the plain 365-day option is offered.
-        If UnitValue(90).Value < 1 Then
+        If UnitValue(txtTimeYears.Tag).Value < 1 Then
             op365PlusLeapYear.Visible = True
             op365PlusLeapYear.Text = "Assume a 365 day year."
             op365Plus1LeapYear.Visible = False
@@ -189,9 +189,9 @@ Partial Public Class BramevanMain
             ' option stays checked.
             If SkipOption1 = True Then op365PlusLeapYear.Checked = True
             SkipOption1 = False
-        ElseIf Int(UnitValue(90).Value / 4) = UnitValue(90).Value / 4 Then
+        ElseIf Int(UnitValue(txtTimeYears.Tag).Value / 4) = UnitValue(txtTimeYears.Tag).Value / 4 Then
             op365PlusLeapYear.Visible = True
-            LeapYear1 = UnitValue(90).Value / 4
+            LeapYear1 = UnitValue(txtTimeYears.Tag).Value / 4
             If LeapYear1 = 1 Then
                 op365PlusLeapYear.Text = "Assume 365 day years and include " + Str(LeapYear1) + " leap year."
             Else
@@ -205,7 +205,7 @@ Partial Public Class BramevanMain
             op365Plus1LeapYear.Visible = True
             ' Otherwise the count depends on where the span starts. For example, 6 gives either 1
             ' or 2 leap years, so both options are offered.
-            LeapYear1 = Int(UnitValue(90).Value / 4)
+            LeapYear1 = Int(UnitValue(txtTimeYears.Tag).Value / 4)
             LeapYear2 = LeapYear1 + 1
             If LeapYear1 = 1 Then
                 op365PlusLeapYear.Text = "Assume 365 day years and include " + Str(LeapYear1) + " leap year."
@@ -339,8 +339,8 @@ Partial Public Class BramevanMain
                 SetBP_CopyMenusVisibilityToFalse()
                 .cmdCalcThisYes.Focus()
                 BoilingPointEnableControls(False)
-                ' The offset from 66 picks which of the three fields gets the arrow.
-                Select Case BPFocusOrderTag(AlternateCalcValues) - 66
+                ' The offset from BPMinTag picks which of the three fields gets the arrow.
+                Select Case BPFocusOrderTag(AlternateCalcValues) - BPMinTag
                     Case 0
                         .picArrowBP.Visible = True
                     Case 1

@@ -671,12 +671,12 @@ Partial Public Class BramevanMain
     End Sub
     Private Sub tbVolume_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbVolume.Enter
 
-        UnitValueFocusTag = 106
+        UnitValueFocusTag = txtVolumeMilliliters.Tag
 
     End Sub
     Private Sub tbWeight_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbWeight.Enter
 
-        UnitValueFocusTag = 118
+        UnitValueFocusTag = txtWeightGrams.Tag
 
     End Sub
 
