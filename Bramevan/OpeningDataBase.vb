@@ -39,14 +39,12 @@ Public Class OpeningDataBase
         With e.Graphics
             Dim rectPen As New Pen(Color.Black, 5)
             .DrawRectangle(rectPen, 0, 0, Me.Width, Me.Height)
-            Dim msgFont As New Font(System.Drawing.FontFamily.GenericSansSerif, 10)
             Dim titleFont As New System.Drawing.Font("Arial", 16)
             Dim blackBrush As New SolidBrush(Color.Black)
             ' The designer label is hidden, so this painted string is the visible message; a
             ' FormText change after showing appears only on the next repaint.
             .DrawString(m_FormText, titleFont, blackBrush, 50, 50)
             rectPen.Dispose()
-            msgFont.Dispose()
             titleFont.Dispose()
             blackBrush.Dispose()
         End With

@@ -16,28 +16,26 @@ Public Class ImportDatabaseWait
         End Set
     End Property
 
-    Private Sub OpeningDataBase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ImportDatabaseWait_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     ''' <summary>
     ''' Draws a 5-pixel black border and FormText in 16-point Arial at (50, 50).
     ''' </summary>
-    Private Sub OpeningDataBase_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub ImportDatabaseWait_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
 
         Dim graphicsObj As Graphics = e.Graphics
         Dim myPen As New Pen(Color.Black, 5)
 
         graphicsObj.DrawRectangle(myPen, 0, 0, Me.Width, Me.Height)
 
-        Dim NormalFont As New Drawing.Font(FontFamily.GenericSansSerif, 10)
         Dim NewFont As New Drawing.Font("Arial", 16)
-        Dim myBrush2 As New SolidBrush(Color.Black)
+        Dim myBrush As New SolidBrush(Color.Black)
 
-        graphicsObj.DrawString(m_FormText, NewFont, myBrush2, 50.0F, 50.0F)
+        graphicsObj.DrawString(m_FormText, NewFont, myBrush, 50.0F, 50.0F)
         myPen.Dispose()
-        NormalFont.Dispose()
         NewFont.Dispose()
-        myBrush2.Dispose()
+        myBrush.Dispose()
 
     End Sub
 

@@ -53,7 +53,7 @@ Public Class MatListForm
 
         ' This holds either the filtered DataView or the full "Materials List" table, depending on
         ' MatListFiltered.
-        Dim DataViews As Object = New Object
+        Dim ListDataSource As Object
 
         With Me
 
@@ -67,7 +67,7 @@ Public Class MatListForm
                 .cmdImportList.Enabled = False
 
                 'Use filtered data set.
-                DataViews = FilteredMatListDataView
+                ListDataSource = FilteredMatListDataView
 
                 'Set up binding for filtered data.
                 MatListBindingManagerBase = .BindingContext(FilteredMatListDataView)
@@ -82,7 +82,7 @@ Public Class MatListForm
 
 
                 'Use normal dataset.
-                DataViews = MatListDataSet.Tables("Materials List")
+                ListDataSource = MatListDataSet.Tables("Materials List")
 
                 'Set up binding for normal data.
                 MatListBindingManagerBase = .BindingContext(MatListDataSet, "Materials List")
@@ -91,27 +91,26 @@ Public Class MatListForm
 
             ConnectMatList()
 
-            .txtReaProName.DataBindings.Add("Text", DataViews, "Reactant Name")
+            .txtReaProName.DataBindings.Add("Text", ListDataSource, "Reactant Name")
 
 
             ' This is added before the density binding because lblDensConcWt_TextChanged reads
             ' m_DensConcWtFormProp to pick its caption.
-            .DataBindings.Add("DensConcWtFormProp", DataViews, "Dens Conc Wt")
-            .lblMoleWt.DataBindings.Add("Text", DataViews, "Mole Weight")
-            .stbMolFormula.DataBindings.Add("RTF", DataViews, "Emp FormulaRTF")
-            .lblDensConcWt.DataBindings.Add("Text", DataViews, "Density")
-            .lblDensOfSol.DataBindings.Add("Text", DataViews, "Density of Solution")
-            .lblMP.DataBindings.Add("Text", DataViews, "Melting Point")
-            .lblBP.DataBindings.Add("Text", DataViews, "Boiling Point")
-            .lblPress.DataBindings.Add("Text", DataViews, "Pressure")
-            .txtMiscInfo.DataBindings.Add("Text", DataViews, "Miscellaneous Info")
+            .DataBindings.Add("DensConcWtFormProp", ListDataSource, "Dens Conc Wt")
+            .lblMoleWt.DataBindings.Add("Text", ListDataSource, "Mole Weight")
+            .stbMolFormula.DataBindings.Add("RTF", ListDataSource, "Emp FormulaRTF")
+            .lblDensConcWt.DataBindings.Add("Text", ListDataSource, "Density")
+            .lblDensOfSol.DataBindings.Add("Text", ListDataSource, "Density of Solution")
+            .lblMP.DataBindings.Add("Text", ListDataSource, "Melting Point")
+            .lblBP.DataBindings.Add("Text", ListDataSource, "Boiling Point")
+            .lblPress.DataBindings.Add("Text", ListDataSource, "Pressure")
+            .txtMiscInfo.DataBindings.Add("Text", ListDataSource, "Miscellaneous Info")
 
             ' This is the count at load time and is not updated after adding or deleting.
             .lblNoOfItems.Text = .lstMatList.Items.Count
             .lblReactantNo.Text = CurrentReaProNumberProp
 
            .chkCopyToDegC.Visible = IsCopyValuesToTemp_Pres_BPChkBoxVisible
-           .lblzMaterialsAdded.Visible = IsAddToReactant_ProductLabel_TextBox_ButtonsVisible
            .lblzMaterialsAdded.Visible = IsAddToReactant_ProductLabel_TextBox_ButtonsVisible
            .lblReactantNo.Visible = IsAddToReactant_ProductLabel_TextBox_ButtonsVisible
            .cmdPreviousRea.Visible = IsAddToReactant_ProductLabel_TextBox_ButtonsVisible
@@ -137,8 +136,6 @@ Public Class MatListForm
 
     Private Sub lblMoleWt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblMoleWt.TextChanged
 
-        Dim MatListDataSet As DataSet = GlobalModule.MatListDataSet
-
         Dim MoleWt As Single
 
         ' Zero, blank or non-numeric text (Val gives 0) clears both displays and resets MoleWtProp
@@ -160,7 +157,7 @@ Public Class MatListForm
 
             If MoleWt < 0 Then
 
-                Me.lblMoleWtDisplay.Text = CSng(System.Math.Abs(MoleWt))
+                Me.lblMoleWtDisplay.Text = System.Math.Abs(MoleWt)
                 Me.lblManInput.Text = "yes"
                 ManualMWProp = True
 
@@ -174,8 +171,6 @@ Public Class MatListForm
             End If 'MoleWt < 0 Then
 
         End If 'Val(Me.lblMoleWt.Text) = 0 Then
-
-        MatListDataSet = Nothing
 
     End Sub 'lblMoleWt_TextChanged()
 
@@ -499,11 +494,11 @@ Public Class MatListForm
 
         Call CommonFileDialogSettings(Me.dlgOpenFileForImport)
 
-        Dim DialogResult As Windows.Forms.DialogResult
+        Dim dlgResult As Windows.Forms.DialogResult
 
-        DialogResult = Me.dlgOpenFileForImport.ShowDialog()
+        dlgResult = Me.dlgOpenFileForImport.ShowDialog()
 
-        If DialogResult = Windows.Forms.DialogResult.OK Then
+        If dlgResult = Windows.Forms.DialogResult.OK Then
 
             ImportDBName = Me.dlgOpenFileForImport.FileName
 
