@@ -393,7 +393,7 @@ Public Class ScriptTextBox
         MyBase.OnForeColorChanged(e)
         txtTextBox.ForeColor = MyBase.ForeColor
     End Sub
-    Private Sub SubscriptTextBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ScriptTextBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ControlLoading = True
         ' Make the background color of the image transparent.
         Dim b As Bitmap = CType(picDataIndicator.Image, Bitmap)
