@@ -164,10 +164,8 @@ Public Class AddToMatListForm
             If stbMoleFormula.Text.Trim = "" Then
                 txtMoleWt.Text = ""
             Else
-                ' The handler also runs for cmdOK.Click, where sender is a Button; resetting it
-                ' keeps the ScriptTextBox cast from failing.
-                sender = stbMoleFormula
-                Call UpdateEmpFormulaBox(CType(sender, ScriptTextBox.ScriptTextBox), txtMoleWt)
+                ' The handler also runs for cmdOK.Click, so the formula box is passed, not sender.
+                Call UpdateEmpFormulaBox(stbMoleFormula, txtMoleWt)
             End If
         End If
 

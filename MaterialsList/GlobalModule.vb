@@ -142,7 +142,6 @@ Module GlobalModule
 
         Dim AlphaMsg As String
         Dim IsAlphaNameBeingChanged As Boolean
-        Dim MatListViewForm As MatListForm = GlobalMatListForm
         Dim dv = New DataView(MatListDataSet.Tables(0))
         Dim Filter As String
         Dim RowCount As Long
@@ -198,8 +197,6 @@ Module GlobalModule
                 EditForm.lblAlphaNameRename.Visible = False
             End If
         End If
-
-        MatListViewForm = Nothing
 
         With EditForm
 
@@ -683,7 +680,6 @@ Module GlobalModule
         Dim Filter As String
         Dim dr() As DataRow
         Dim ErrorMsg As String
-        Dim FENNODEXSearchRoutines As New FENNODEX201.SearchRoutinesClass
         Dim OverWriteFrm As OverWriteQuestion = New OverWriteQuestion
         Dim ReaProName As String
 
