@@ -443,14 +443,15 @@ Module GlobalModule
             MatListViewForm.BindingContext(MatListDataSet, "Materials List").AddNew()
             ' The added row joins the table's Rows only when its edit ends.
             MatListViewForm.BindingContext(MatListDataSet, "Materials List").EndCurrentEdit()
-            ' The new row is last, so its index is Count - 1. With 25 rows before AddNew, both the
-            ' index and the PrimaryKey become 25.
+            ' The new row is last, so its index is Count - 1. Rows read from the file keep the keys
+            ' that the database gave them (from 1, with gaps after deletes), so the new row's
+            ' PrimaryKey is one more than the largest key in the table, deleted rows included.
             NewRowIndex = MatListViewForm.BindingContext(MatListDataSet, "Materials List").Count - 1
             MatListViewForm.BindingContext(MatListDataSet, "Materials List").Position = NewRowIndex
 
             'Set the primary key value
             drEdit = CType(MatListViewForm.BindingContext(MatListDataSet, "Materials List").Current, DataRowView).Row
-            drEdit.Item("PrimaryKey") = NewRowIndex
+            drEdit.Item("PrimaryKey") = Val(New DataView(MatListDataSet.Tables("Materials List"), "", "PrimaryKey DESC", DataViewRowState.CurrentRows Or DataViewRowState.Deleted).Item(0)("PrimaryKey").ToString) + 1
         Else
             ' A list index is not a table row index once rows are deleted or the list is filtered,
             ' so the row is taken from the selected item or, for a rename, found in the table by

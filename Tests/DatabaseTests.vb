@@ -110,6 +110,22 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub DeleteRemovesAMaterialAddedSinceTheListOpened()
+        Using Answerer As New DialogAnswerer(DialogAnswerer.Click("cmdAdd"), AddPropanol,
+                                             Sub(Dialog)
+                                                 Dim List As MatListForm = CType(Dialog, MatListForm)
+                                                 List.lstMatList.SelectedIndex = List.lstMatList.FindStringExact("Propanol, 2-")
+                                                 List.cmdDelete.PerformClick()
+                                                 List.cmdOK.PerformClick()
+                                             End Sub)
+            Main.mnsListsMaterialsList.PerformClick()
+            Assert.Equal(3, Answerer.Seen.Count)
+        End Using
+        Dim Stored As Dictionary(Of String, String) = ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName)
+        Assert.Equal("Ethanol;Hydrochloric acid;Water", String.Join(";", Stored.Keys.OrderBy(Function(Name) Name)))
+    End Sub
+
+    <Fact>
     Public Sub ReplaceRenamesTheEditedMaterial()
         Using Answerer As New DialogAnswerer(Sub(Dialog)
                                                  Dim List As MatListForm = CType(Dialog, MatListForm)
