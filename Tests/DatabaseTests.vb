@@ -198,6 +198,25 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub EditOfTheItemSelectedAsTheListOpensKeepsItsAlphabeticName()
+        ConfigurationValuesToSave.DefaultDatabaseName = MakeMatList("First.cdb", {"Toluene", "0.867", 0, 110.5, 760}, {"Acetone", "0.791", 0, 56, 760})
+        Dim Shown As String = ""
+        Using Answerer As New DialogAnswerer(DialogAnswerer.Click("cmdEdit"),
+                                             Sub(Dialog)
+                                                 Dim Edit As AddToMatListForm = CType(Dialog, AddToMatListForm)
+                                                 Shown = Edit.txtAlphaName.Text
+                                                 Edit.txtBP.Focus()
+                                                 Edit.txtBP.Text = "56.5"
+                                                 Edit.cmdYes.PerformClick()
+                                             End Sub, DialogAnswerer.Click("cmdOK"))
+            Main.mnsListsMaterialsList.PerformClick()
+            Assert.Equal(3, Answerer.Seen.Count)
+        End Using
+        Assert.Equal("Acetone", Shown)
+        Assert.Equal("Acetone", ReadMatList(ConfigurationValuesToSave.DefaultDatabaseName, "Alpha Reactant Name")("Acetone"))
+    End Sub
+
+    <Fact>
     Public Sub AFileThatIsNoMaterialsListLeavesNoListSelected()
         Dim NotAList As String = Path.Combine(Folder, "notalist.cdb")
         File.WriteAllText(NotAList, "not a materials list")
