@@ -653,7 +653,8 @@ Module GlobalModule
     Public Sub ConnectMatList()
         Dim MatListViewForm As MatListForm = GlobalMatListForm
         With MatListViewForm
-            ' Set before the DataSource, so that the selection made when it is bound already reads the name and the key.
+            ' Set before the DataSource, so that the selection made when it is bound already reads
+            ' the name and the key.
             .lstMatList.DisplayMember = "Alpha Reactant Name"
             .lstMatList.ValueMember = "PrimaryKey"
             If MatListFiltered Then
